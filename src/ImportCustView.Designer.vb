@@ -1,0 +1,1424 @@
+Imports System.ComponentModel
+Partial Class ImportCustView
+    Inherits System.Windows.Forms.Form
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(ImportCustView))
+        Me.m_CmdSourceLoad = New System.Windows.Forms.Button()
+        Me.BillingBindingNavigator = New System.Windows.Forms.BindingNavigator(Me.components)
+        Me.BillingBindingSourceLive = New System.Windows.Forms.BindingSource(Me.components)
+        Me.EvmeRelCustomerDataSet = New AppendTools.EvmeRelCustomerDataSet()
+        Me.BindingNavigatorCountItem = New System.Windows.Forms.ToolStripLabel()
+        Me.BindingNavigatorMoveFirstItem = New System.Windows.Forms.ToolStripButton()
+        Me.BindingNavigatorMovePreviousItem = New System.Windows.Forms.ToolStripButton()
+        Me.BindingNavigatorSeparator = New System.Windows.Forms.ToolStripSeparator()
+        Me.BindingNavigatorPositionItem = New System.Windows.Forms.ToolStripTextBox()
+        Me.BindingNavigatorSeparator1 = New System.Windows.Forms.ToolStripSeparator()
+        Me.BindingNavigatorMoveNextItem = New System.Windows.Forms.ToolStripButton()
+        Me.BindingNavigatorMoveLastItem = New System.Windows.Forms.ToolStripButton()
+        Me.BindingNavigatorSeparator2 = New System.Windows.Forms.ToolStripSeparator()
+        Me.CustImportBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.TaldarenInventoryDataSet = New AppendTools.TaldarenInventoryDataSet()
+        Me.InventoryBindingSourceLive = New System.Windows.Forms.BindingSource(Me.components)
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.m_SourceHeader = New System.Windows.Forms.Label()
+        Me.m_VersionNo = New System.Windows.Forms.Label()
+        Me.TableAdapterManagerTaldaren = New AppendTools.TaldarenInventoryDataSetTableAdapters.TableAdapterManager()
+        Me.CustImportTableAdapter = New AppendTools.TaldarenInventoryDataSetTableAdapters.CustImportTableAdapter()
+        Me.LoadDataThreadAD1 = New AppendTools.LoadDataThreadAD(Me.components)
+        Me.BillingTableAdapterLive = New AppendTools.EvmeRelCustomerDataSetTableAdapters.BillingTableAdapter()
+        Me.TableAdapterManagerLive = New AppendTools.EvmeRelCustomerDataSetTableAdapters.TableAdapterManager()
+        Me.ShipToTableAdapterLive = New AppendTools.EvmeRelCustomerDataSetTableAdapters.ShipToTableAdapter()
+        Me.ShipToBindingSourceLive = New System.Windows.Forms.BindingSource(Me.components)
+        Me.BillingDataGridView = New System.Windows.Forms.DataGridView()
+        Me.DataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn3 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn4 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn5 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn6 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn7 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn8 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn9 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn10 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn11 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn12 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn13 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn14 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn15 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn16 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn17 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn18 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn19 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn20 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn21 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn22 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn23 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn24 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn25 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn26 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewCheckBoxColumn1 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.DataGridViewTextBoxColumn27 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn28 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn29 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn30 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn31 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn32 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn33 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn34 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn35 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn36 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn37 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn38 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn39 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn40 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn41 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn42 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn43 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn44 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn45 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn46 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn47 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn48 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn49 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn50 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn51 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn52 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn53 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn54 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn55 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn56 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn57 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn58 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn59 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn60 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn61 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn62 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn63 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn64 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn65 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewCheckBoxColumn2 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.DataGridViewCheckBoxColumn3 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.DataGridViewCheckBoxColumn4 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.DataGridViewTextBoxColumn66 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewCheckBoxColumn5 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.DataGridViewCheckBoxColumn6 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.DataGridViewCheckBoxColumn7 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.DataGridViewTextBoxColumn67 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn68 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn69 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewCheckBoxColumn8 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.DataGridViewTextBoxColumn70 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn71 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn72 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn73 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn74 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn75 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn76 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn77 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewCheckBoxColumn9 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.DataGridViewTextBoxColumn78 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewCheckBoxColumn10 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.DataGridViewCheckBoxColumn11 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.DataGridViewCheckBoxColumn12 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.DataGridViewCheckBoxColumn13 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.DataGridViewCheckBoxColumn14 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.DataGridViewTextBoxColumn79 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.ShipToDataGridView = New System.Windows.Forms.DataGridView()
+        Me.DataGridViewTextBoxColumn80 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn81 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn82 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn83 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn84 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn85 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn86 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn87 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn88 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn89 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn90 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn91 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn92 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn93 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn94 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn95 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn96 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn97 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn98 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn99 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn100 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn101 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn102 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn103 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn104 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewCheckBoxColumn15 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.DataGridViewTextBoxColumn105 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn106 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn107 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn108 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn109 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn110 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn111 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn112 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn113 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn114 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn115 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn116 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn117 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn118 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn119 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn120 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn121 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn122 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn123 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn124 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn125 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn126 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn127 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewCheckBoxColumn16 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.DataGridViewTextBoxColumn128 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewCheckBoxColumn17 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.DataGridViewTextBoxColumn129 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn130 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn131 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn132 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewCheckBoxColumn18 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.DataGridViewCheckBoxColumn19 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.DataGridViewCheckBoxColumn20 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.DataGridViewCheckBoxColumn21 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.DataGridViewCheckBoxColumn22 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.DataGridViewCheckBoxColumn23 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.DataGridViewCheckBoxColumn24 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.DataGridViewCheckBoxColumn25 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.DataGridViewCheckBoxColumn26 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.DataGridViewCheckBoxColumn27 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.DataGridViewTextBoxColumn133 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        CType(Me.BillingBindingNavigator, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.BillingBindingNavigator.SuspendLayout()
+        CType(Me.BillingBindingSourceLive, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.EvmeRelCustomerDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.CustImportBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TaldarenInventoryDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.InventoryBindingSourceLive, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ShipToBindingSourceLive, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.BillingDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ShipToDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'm_CmdSourceLoad
+        '
+        Me.m_CmdSourceLoad.Location = New System.Drawing.Point(798, 540)
+        Me.m_CmdSourceLoad.Name = "m_CmdSourceLoad"
+        Me.m_CmdSourceLoad.Size = New System.Drawing.Size(75, 23)
+        Me.m_CmdSourceLoad.TabIndex = 1
+        Me.m_CmdSourceLoad.Text = "Load"
+        Me.m_CmdSourceLoad.UseVisualStyleBackColor = True
+        '
+        'BillingBindingNavigator
+        '
+        Me.BillingBindingNavigator.AddNewItem = Nothing
+        Me.BillingBindingNavigator.BindingSource = Me.BillingBindingSourceLive
+        Me.BillingBindingNavigator.CountItem = Me.BindingNavigatorCountItem
+        Me.BillingBindingNavigator.DeleteItem = Nothing
+        Me.BillingBindingNavigator.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.BillingBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BindingNavigatorMoveFirstItem, Me.BindingNavigatorMovePreviousItem, Me.BindingNavigatorSeparator, Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator1, Me.BindingNavigatorMoveNextItem, Me.BindingNavigatorMoveLastItem, Me.BindingNavigatorSeparator2})
+        Me.BillingBindingNavigator.Location = New System.Drawing.Point(0, 586)
+        Me.BillingBindingNavigator.MoveFirstItem = Me.BindingNavigatorMoveFirstItem
+        Me.BillingBindingNavigator.MoveLastItem = Me.BindingNavigatorMoveLastItem
+        Me.BillingBindingNavigator.MoveNextItem = Me.BindingNavigatorMoveNextItem
+        Me.BillingBindingNavigator.MovePreviousItem = Me.BindingNavigatorMovePreviousItem
+        Me.BillingBindingNavigator.Name = "BillingBindingNavigator"
+        Me.BillingBindingNavigator.PositionItem = Me.BindingNavigatorPositionItem
+        Me.BillingBindingNavigator.Size = New System.Drawing.Size(884, 25)
+        Me.BillingBindingNavigator.TabIndex = 2
+        Me.BillingBindingNavigator.Text = "BindingNavigator1"
+        '
+        'BillingBindingSourceLive
+        '
+        Me.BillingBindingSourceLive.DataMember = "Billing"
+        Me.BillingBindingSourceLive.DataSource = Me.EvmeRelCustomerDataSet
+        '
+        'EvmeRelCustomerDataSet
+        '
+        Me.EvmeRelCustomerDataSet.DataSetName = "EvmeRelCustomerDataSet"
+        Me.EvmeRelCustomerDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'BindingNavigatorCountItem
+        '
+        Me.BindingNavigatorCountItem.Name = "BindingNavigatorCountItem"
+        Me.BindingNavigatorCountItem.Size = New System.Drawing.Size(35, 22)
+        Me.BindingNavigatorCountItem.Text = "of {0}"
+        Me.BindingNavigatorCountItem.ToolTipText = "Total number of items"
+        '
+        'BindingNavigatorMoveFirstItem
+        '
+        Me.BindingNavigatorMoveFirstItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.BindingNavigatorMoveFirstItem.Image = CType(resources.GetObject("BindingNavigatorMoveFirstItem.Image"), System.Drawing.Image)
+        Me.BindingNavigatorMoveFirstItem.Name = "BindingNavigatorMoveFirstItem"
+        Me.BindingNavigatorMoveFirstItem.RightToLeftAutoMirrorImage = True
+        Me.BindingNavigatorMoveFirstItem.Size = New System.Drawing.Size(23, 22)
+        Me.BindingNavigatorMoveFirstItem.Text = "Move first"
+        '
+        'BindingNavigatorMovePreviousItem
+        '
+        Me.BindingNavigatorMovePreviousItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.BindingNavigatorMovePreviousItem.Image = CType(resources.GetObject("BindingNavigatorMovePreviousItem.Image"), System.Drawing.Image)
+        Me.BindingNavigatorMovePreviousItem.Name = "BindingNavigatorMovePreviousItem"
+        Me.BindingNavigatorMovePreviousItem.RightToLeftAutoMirrorImage = True
+        Me.BindingNavigatorMovePreviousItem.Size = New System.Drawing.Size(23, 22)
+        Me.BindingNavigatorMovePreviousItem.Text = "Move previous"
+        '
+        'BindingNavigatorSeparator
+        '
+        Me.BindingNavigatorSeparator.Name = "BindingNavigatorSeparator"
+        Me.BindingNavigatorSeparator.Size = New System.Drawing.Size(6, 25)
+        '
+        'BindingNavigatorPositionItem
+        '
+        Me.BindingNavigatorPositionItem.AccessibleName = "Position"
+        Me.BindingNavigatorPositionItem.AutoSize = False
+        Me.BindingNavigatorPositionItem.Name = "BindingNavigatorPositionItem"
+        Me.BindingNavigatorPositionItem.Size = New System.Drawing.Size(50, 23)
+        Me.BindingNavigatorPositionItem.Text = "0"
+        Me.BindingNavigatorPositionItem.ToolTipText = "Current position"
+        '
+        'BindingNavigatorSeparator1
+        '
+        Me.BindingNavigatorSeparator1.Name = "BindingNavigatorSeparator1"
+        Me.BindingNavigatorSeparator1.Size = New System.Drawing.Size(6, 25)
+        '
+        'BindingNavigatorMoveNextItem
+        '
+        Me.BindingNavigatorMoveNextItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.BindingNavigatorMoveNextItem.Image = CType(resources.GetObject("BindingNavigatorMoveNextItem.Image"), System.Drawing.Image)
+        Me.BindingNavigatorMoveNextItem.Name = "BindingNavigatorMoveNextItem"
+        Me.BindingNavigatorMoveNextItem.RightToLeftAutoMirrorImage = True
+        Me.BindingNavigatorMoveNextItem.Size = New System.Drawing.Size(23, 22)
+        Me.BindingNavigatorMoveNextItem.Text = "Move next"
+        '
+        'BindingNavigatorMoveLastItem
+        '
+        Me.BindingNavigatorMoveLastItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.BindingNavigatorMoveLastItem.Image = CType(resources.GetObject("BindingNavigatorMoveLastItem.Image"), System.Drawing.Image)
+        Me.BindingNavigatorMoveLastItem.Name = "BindingNavigatorMoveLastItem"
+        Me.BindingNavigatorMoveLastItem.RightToLeftAutoMirrorImage = True
+        Me.BindingNavigatorMoveLastItem.Size = New System.Drawing.Size(23, 22)
+        Me.BindingNavigatorMoveLastItem.Text = "Move last"
+        '
+        'BindingNavigatorSeparator2
+        '
+        Me.BindingNavigatorSeparator2.Name = "BindingNavigatorSeparator2"
+        Me.BindingNavigatorSeparator2.Size = New System.Drawing.Size(6, 25)
+        '
+        'CustImportBindingSource
+        '
+        Me.CustImportBindingSource.DataMember = "CustImport"
+        Me.CustImportBindingSource.DataSource = Me.TaldarenInventoryDataSet
+        '
+        'TaldarenInventoryDataSet
+        '
+        Me.TaldarenInventoryDataSet.DataSetName = "TaldarenInventoryDataSet"
+        Me.TaldarenInventoryDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label1.Location = New System.Drawing.Point(8, 5)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(178, 17)
+        Me.Label1.TabIndex = 4
+        Me.Label1.Text = "Source Data (Imported)"
+        '
+        'm_SourceHeader
+        '
+        Me.m_SourceHeader.AutoSize = True
+        Me.m_SourceHeader.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.m_SourceHeader.Location = New System.Drawing.Point(788, 564)
+        Me.m_SourceHeader.Name = "m_SourceHeader"
+        Me.m_SourceHeader.Size = New System.Drawing.Size(92, 15)
+        Me.m_SourceHeader.TabIndex = 10
+        Me.m_SourceHeader.Text = "Source Table"
+        '
+        'm_VersionNo
+        '
+        Me.m_VersionNo.AutoSize = True
+        Me.m_VersionNo.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.m_VersionNo.Location = New System.Drawing.Point(827, 3)
+        Me.m_VersionNo.Name = "m_VersionNo"
+        Me.m_VersionNo.Size = New System.Drawing.Size(33, 15)
+        Me.m_VersionNo.TabIndex = 30
+        Me.m_VersionNo.Text = "v1.1"
+        '
+        'TableAdapterManagerTaldaren
+        '
+        Me.TableAdapterManagerTaldaren.BackupDataSetBeforeUpdate = False
+        Me.TableAdapterManagerTaldaren.BillingTableAdapter = Nothing
+        Me.TableAdapterManagerTaldaren.CustImportTableAdapter = Me.CustImportTableAdapter
+        Me.TableAdapterManagerTaldaren.HistoryTableAdapter = Nothing
+        Me.TableAdapterManagerTaldaren.InventoryTableAdapter = Nothing
+        Me.TableAdapterManagerTaldaren.InvtImportTableAdapter = Nothing
+        Me.TableAdapterManagerTaldaren.SalesCallTranTableAdapter = Nothing
+        Me.TableAdapterManagerTaldaren.ShipToTableAdapter = Nothing
+        Me.TableAdapterManagerTaldaren.UpdateOrder = AppendTools.TaldarenInventoryDataSetTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
+        '
+        'CustImportTableAdapter
+        '
+        Me.CustImportTableAdapter.ClearBeforeFill = True
+        '
+        'BillingTableAdapterLive
+        '
+        Me.BillingTableAdapterLive.ClearBeforeFill = True
+        '
+        'TableAdapterManagerLive
+        '
+        Me.TableAdapterManagerLive.BackupDataSetBeforeUpdate = False
+        Me.TableAdapterManagerLive.BillingTableAdapter = Me.BillingTableAdapterLive
+        Me.TableAdapterManagerLive.CreditCardTableAdapter = Nothing
+        Me.TableAdapterManagerLive.DiscountTableAdapter = Nothing
+        Me.TableAdapterManagerLive.HistoryTableAdapter = Nothing
+        Me.TableAdapterManagerLive.PrdBalFwdTableAdapter = Nothing
+        Me.TableAdapterManagerLive.SalesCallTranTableAdapter = Nothing
+        Me.TableAdapterManagerLive.ShipToTableAdapter = Me.ShipToTableAdapterLive
+        Me.TableAdapterManagerLive.SubCustListTableAdapter = Nothing
+        Me.TableAdapterManagerLive.SysDiscTableAdapter = Nothing
+        Me.TableAdapterManagerLive.UpdateOrder = AppendTools.EvmeRelCustomerDataSetTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
+        '
+        'ShipToTableAdapterLive
+        '
+        Me.ShipToTableAdapterLive.ClearBeforeFill = True
+        '
+        'ShipToBindingSourceLive
+        '
+        Me.ShipToBindingSourceLive.DataMember = "ShipTo"
+        Me.ShipToBindingSourceLive.DataSource = Me.EvmeRelCustomerDataSet
+        '
+        'BillingDataGridView
+        '
+        Me.BillingDataGridView.AllowUserToAddRows = False
+        Me.BillingDataGridView.AllowUserToOrderColumns = True
+        Me.BillingDataGridView.AllowUserToResizeColumns = False
+        Me.BillingDataGridView.AllowUserToResizeRows = False
+        Me.BillingDataGridView.AutoGenerateColumns = False
+        Me.BillingDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.BillingDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn6, Me.DataGridViewTextBoxColumn7, Me.DataGridViewTextBoxColumn8, Me.DataGridViewTextBoxColumn9, Me.DataGridViewTextBoxColumn10, Me.DataGridViewTextBoxColumn11, Me.DataGridViewTextBoxColumn12, Me.DataGridViewTextBoxColumn13, Me.DataGridViewTextBoxColumn14, Me.DataGridViewTextBoxColumn15, Me.DataGridViewTextBoxColumn16, Me.DataGridViewTextBoxColumn17, Me.DataGridViewTextBoxColumn18, Me.DataGridViewTextBoxColumn19, Me.DataGridViewTextBoxColumn20, Me.DataGridViewTextBoxColumn21, Me.DataGridViewTextBoxColumn22, Me.DataGridViewTextBoxColumn23, Me.DataGridViewTextBoxColumn24, Me.DataGridViewTextBoxColumn25, Me.DataGridViewTextBoxColumn26, Me.DataGridViewCheckBoxColumn1, Me.DataGridViewTextBoxColumn27, Me.DataGridViewTextBoxColumn28, Me.DataGridViewTextBoxColumn29, Me.DataGridViewTextBoxColumn30, Me.DataGridViewTextBoxColumn31, Me.DataGridViewTextBoxColumn32, Me.DataGridViewTextBoxColumn33, Me.DataGridViewTextBoxColumn34, Me.DataGridViewTextBoxColumn35, Me.DataGridViewTextBoxColumn36, Me.DataGridViewTextBoxColumn37, Me.DataGridViewTextBoxColumn38, Me.DataGridViewTextBoxColumn39, Me.DataGridViewTextBoxColumn40, Me.DataGridViewTextBoxColumn41, Me.DataGridViewTextBoxColumn42, Me.DataGridViewTextBoxColumn43, Me.DataGridViewTextBoxColumn44, Me.DataGridViewTextBoxColumn45, Me.DataGridViewTextBoxColumn46, Me.DataGridViewTextBoxColumn47, Me.DataGridViewTextBoxColumn48, Me.DataGridViewTextBoxColumn49, Me.DataGridViewTextBoxColumn50, Me.DataGridViewTextBoxColumn51, Me.DataGridViewTextBoxColumn52, Me.DataGridViewTextBoxColumn53, Me.DataGridViewTextBoxColumn54, Me.DataGridViewTextBoxColumn55, Me.DataGridViewTextBoxColumn56, Me.DataGridViewTextBoxColumn57, Me.DataGridViewTextBoxColumn58, Me.DataGridViewTextBoxColumn59, Me.DataGridViewTextBoxColumn60, Me.DataGridViewTextBoxColumn61, Me.DataGridViewTextBoxColumn62, Me.DataGridViewTextBoxColumn63, Me.DataGridViewTextBoxColumn64, Me.DataGridViewTextBoxColumn65, Me.DataGridViewCheckBoxColumn2, Me.DataGridViewCheckBoxColumn3, Me.DataGridViewCheckBoxColumn4, Me.DataGridViewTextBoxColumn66, Me.DataGridViewCheckBoxColumn5, Me.DataGridViewCheckBoxColumn6, Me.DataGridViewCheckBoxColumn7, Me.DataGridViewTextBoxColumn67, Me.DataGridViewTextBoxColumn68, Me.DataGridViewTextBoxColumn69, Me.DataGridViewCheckBoxColumn8, Me.DataGridViewTextBoxColumn70, Me.DataGridViewTextBoxColumn71, Me.DataGridViewTextBoxColumn72, Me.DataGridViewTextBoxColumn73, Me.DataGridViewTextBoxColumn74, Me.DataGridViewTextBoxColumn75, Me.DataGridViewTextBoxColumn76, Me.DataGridViewTextBoxColumn77, Me.DataGridViewCheckBoxColumn9, Me.DataGridViewTextBoxColumn78, Me.DataGridViewCheckBoxColumn10, Me.DataGridViewCheckBoxColumn11, Me.DataGridViewCheckBoxColumn12, Me.DataGridViewCheckBoxColumn13, Me.DataGridViewCheckBoxColumn14, Me.DataGridViewTextBoxColumn79})
+        Me.BillingDataGridView.DataSource = Me.BillingBindingSourceLive
+        Me.BillingDataGridView.Location = New System.Drawing.Point(12, 34)
+        Me.BillingDataGridView.Name = "BillingDataGridView"
+        Me.BillingDataGridView.RowHeadersWidth = 20
+        Me.BillingDataGridView.Size = New System.Drawing.Size(861, 276)
+        Me.BillingDataGridView.TabIndex = 30
+        '
+        'DataGridViewTextBoxColumn1
+        '
+        Me.DataGridViewTextBoxColumn1.DataPropertyName = "c_custno"
+        Me.DataGridViewTextBoxColumn1.HeaderText = "c_custno"
+        Me.DataGridViewTextBoxColumn1.Name = "DataGridViewTextBoxColumn1"
+        '
+        'DataGridViewTextBoxColumn2
+        '
+        Me.DataGridViewTextBoxColumn2.DataPropertyName = "c_company"
+        Me.DataGridViewTextBoxColumn2.HeaderText = "c_company"
+        Me.DataGridViewTextBoxColumn2.Name = "DataGridViewTextBoxColumn2"
+        '
+        'DataGridViewTextBoxColumn3
+        '
+        Me.DataGridViewTextBoxColumn3.DataPropertyName = "c_addr1"
+        Me.DataGridViewTextBoxColumn3.HeaderText = "c_addr1"
+        Me.DataGridViewTextBoxColumn3.Name = "DataGridViewTextBoxColumn3"
+        '
+        'DataGridViewTextBoxColumn4
+        '
+        Me.DataGridViewTextBoxColumn4.DataPropertyName = "c_addr2"
+        Me.DataGridViewTextBoxColumn4.HeaderText = "c_addr2"
+        Me.DataGridViewTextBoxColumn4.Name = "DataGridViewTextBoxColumn4"
+        '
+        'DataGridViewTextBoxColumn5
+        '
+        Me.DataGridViewTextBoxColumn5.DataPropertyName = "c_addr3"
+        Me.DataGridViewTextBoxColumn5.HeaderText = "c_addr3"
+        Me.DataGridViewTextBoxColumn5.Name = "DataGridViewTextBoxColumn5"
+        '
+        'DataGridViewTextBoxColumn6
+        '
+        Me.DataGridViewTextBoxColumn6.DataPropertyName = "c_addr4"
+        Me.DataGridViewTextBoxColumn6.HeaderText = "c_addr4"
+        Me.DataGridViewTextBoxColumn6.Name = "DataGridViewTextBoxColumn6"
+        '
+        'DataGridViewTextBoxColumn7
+        '
+        Me.DataGridViewTextBoxColumn7.DataPropertyName = "c_city"
+        Me.DataGridViewTextBoxColumn7.HeaderText = "c_city"
+        Me.DataGridViewTextBoxColumn7.Name = "DataGridViewTextBoxColumn7"
+        '
+        'DataGridViewTextBoxColumn8
+        '
+        Me.DataGridViewTextBoxColumn8.DataPropertyName = "c_state"
+        Me.DataGridViewTextBoxColumn8.HeaderText = "c_state"
+        Me.DataGridViewTextBoxColumn8.Name = "DataGridViewTextBoxColumn8"
+        '
+        'DataGridViewTextBoxColumn9
+        '
+        Me.DataGridViewTextBoxColumn9.DataPropertyName = "c_zip"
+        Me.DataGridViewTextBoxColumn9.HeaderText = "c_zip"
+        Me.DataGridViewTextBoxColumn9.Name = "DataGridViewTextBoxColumn9"
+        '
+        'DataGridViewTextBoxColumn10
+        '
+        Me.DataGridViewTextBoxColumn10.DataPropertyName = "c_contact"
+        Me.DataGridViewTextBoxColumn10.HeaderText = "c_contact"
+        Me.DataGridViewTextBoxColumn10.Name = "DataGridViewTextBoxColumn10"
+        '
+        'DataGridViewTextBoxColumn11
+        '
+        Me.DataGridViewTextBoxColumn11.DataPropertyName = "c_locphone"
+        Me.DataGridViewTextBoxColumn11.HeaderText = "c_locphone"
+        Me.DataGridViewTextBoxColumn11.Name = "DataGridViewTextBoxColumn11"
+        '
+        'DataGridViewTextBoxColumn12
+        '
+        Me.DataGridViewTextBoxColumn12.DataPropertyName = "c_tolphone"
+        Me.DataGridViewTextBoxColumn12.HeaderText = "c_tolphone"
+        Me.DataGridViewTextBoxColumn12.Name = "DataGridViewTextBoxColumn12"
+        '
+        'DataGridViewTextBoxColumn13
+        '
+        Me.DataGridViewTextBoxColumn13.DataPropertyName = "c_locfaxphone"
+        Me.DataGridViewTextBoxColumn13.HeaderText = "c_locfaxphone"
+        Me.DataGridViewTextBoxColumn13.Name = "DataGridViewTextBoxColumn13"
+        '
+        'DataGridViewTextBoxColumn14
+        '
+        Me.DataGridViewTextBoxColumn14.DataPropertyName = "c_mobilephone"
+        Me.DataGridViewTextBoxColumn14.HeaderText = "c_mobilephone"
+        Me.DataGridViewTextBoxColumn14.Name = "DataGridViewTextBoxColumn14"
+        '
+        'DataGridViewTextBoxColumn15
+        '
+        Me.DataGridViewTextBoxColumn15.DataPropertyName = "c_website"
+        Me.DataGridViewTextBoxColumn15.HeaderText = "c_website"
+        Me.DataGridViewTextBoxColumn15.Name = "DataGridViewTextBoxColumn15"
+        '
+        'DataGridViewTextBoxColumn16
+        '
+        Me.DataGridViewTextBoxColumn16.DataPropertyName = "c_email"
+        Me.DataGridViewTextBoxColumn16.HeaderText = "c_email"
+        Me.DataGridViewTextBoxColumn16.Name = "DataGridViewTextBoxColumn16"
+        '
+        'DataGridViewTextBoxColumn17
+        '
+        Me.DataGridViewTextBoxColumn17.DataPropertyName = "c_taxid"
+        Me.DataGridViewTextBoxColumn17.HeaderText = "c_taxid"
+        Me.DataGridViewTextBoxColumn17.Name = "DataGridViewTextBoxColumn17"
+        '
+        'DataGridViewTextBoxColumn18
+        '
+        Me.DataGridViewTextBoxColumn18.DataPropertyName = "c_terms"
+        Me.DataGridViewTextBoxColumn18.HeaderText = "c_terms"
+        Me.DataGridViewTextBoxColumn18.Name = "DataGridViewTextBoxColumn18"
+        '
+        'DataGridViewTextBoxColumn19
+        '
+        Me.DataGridViewTextBoxColumn19.DataPropertyName = "c_class"
+        Me.DataGridViewTextBoxColumn19.HeaderText = "c_class"
+        Me.DataGridViewTextBoxColumn19.Name = "DataGridViewTextBoxColumn19"
+        '
+        'DataGridViewTextBoxColumn20
+        '
+        Me.DataGridViewTextBoxColumn20.DataPropertyName = "c_balance"
+        Me.DataGridViewTextBoxColumn20.HeaderText = "c_balance"
+        Me.DataGridViewTextBoxColumn20.Name = "DataGridViewTextBoxColumn20"
+        '
+        'DataGridViewTextBoxColumn21
+        '
+        Me.DataGridViewTextBoxColumn21.DataPropertyName = "c_pbalance"
+        Me.DataGridViewTextBoxColumn21.HeaderText = "c_pbalance"
+        Me.DataGridViewTextBoxColumn21.Name = "DataGridViewTextBoxColumn21"
+        '
+        'DataGridViewTextBoxColumn22
+        '
+        Me.DataGridViewTextBoxColumn22.DataPropertyName = "c_cbalance"
+        Me.DataGridViewTextBoxColumn22.HeaderText = "c_cbalance"
+        Me.DataGridViewTextBoxColumn22.Name = "DataGridViewTextBoxColumn22"
+        '
+        'DataGridViewTextBoxColumn23
+        '
+        Me.DataGridViewTextBoxColumn23.DataPropertyName = "c_dteadded"
+        Me.DataGridViewTextBoxColumn23.HeaderText = "c_dteadded"
+        Me.DataGridViewTextBoxColumn23.Name = "DataGridViewTextBoxColumn23"
+        '
+        'DataGridViewTextBoxColumn24
+        '
+        Me.DataGridViewTextBoxColumn24.DataPropertyName = "c_dteupdated"
+        Me.DataGridViewTextBoxColumn24.HeaderText = "c_dteupdated"
+        Me.DataGridViewTextBoxColumn24.Name = "DataGridViewTextBoxColumn24"
+        '
+        'DataGridViewTextBoxColumn25
+        '
+        Me.DataGridViewTextBoxColumn25.DataPropertyName = "c_note"
+        Me.DataGridViewTextBoxColumn25.HeaderText = "c_note"
+        Me.DataGridViewTextBoxColumn25.Name = "DataGridViewTextBoxColumn25"
+        '
+        'DataGridViewTextBoxColumn26
+        '
+        Me.DataGridViewTextBoxColumn26.DataPropertyName = "c_selname"
+        Me.DataGridViewTextBoxColumn26.HeaderText = "c_selname"
+        Me.DataGridViewTextBoxColumn26.Name = "DataGridViewTextBoxColumn26"
+        '
+        'DataGridViewCheckBoxColumn1
+        '
+        Me.DataGridViewCheckBoxColumn1.DataPropertyName = "c_active"
+        Me.DataGridViewCheckBoxColumn1.HeaderText = "c_active"
+        Me.DataGridViewCheckBoxColumn1.Name = "DataGridViewCheckBoxColumn1"
+        '
+        'DataGridViewTextBoxColumn27
+        '
+        Me.DataGridViewTextBoxColumn27.DataPropertyName = "c_curt01"
+        Me.DataGridViewTextBoxColumn27.HeaderText = "c_curt01"
+        Me.DataGridViewTextBoxColumn27.Name = "DataGridViewTextBoxColumn27"
+        '
+        'DataGridViewTextBoxColumn28
+        '
+        Me.DataGridViewTextBoxColumn28.DataPropertyName = "c_curt02"
+        Me.DataGridViewTextBoxColumn28.HeaderText = "c_curt02"
+        Me.DataGridViewTextBoxColumn28.Name = "DataGridViewTextBoxColumn28"
+        '
+        'DataGridViewTextBoxColumn29
+        '
+        Me.DataGridViewTextBoxColumn29.DataPropertyName = "c_curt03"
+        Me.DataGridViewTextBoxColumn29.HeaderText = "c_curt03"
+        Me.DataGridViewTextBoxColumn29.Name = "DataGridViewTextBoxColumn29"
+        '
+        'DataGridViewTextBoxColumn30
+        '
+        Me.DataGridViewTextBoxColumn30.DataPropertyName = "c_curt04"
+        Me.DataGridViewTextBoxColumn30.HeaderText = "c_curt04"
+        Me.DataGridViewTextBoxColumn30.Name = "DataGridViewTextBoxColumn30"
+        '
+        'DataGridViewTextBoxColumn31
+        '
+        Me.DataGridViewTextBoxColumn31.DataPropertyName = "c_curt05"
+        Me.DataGridViewTextBoxColumn31.HeaderText = "c_curt05"
+        Me.DataGridViewTextBoxColumn31.Name = "DataGridViewTextBoxColumn31"
+        '
+        'DataGridViewTextBoxColumn32
+        '
+        Me.DataGridViewTextBoxColumn32.DataPropertyName = "c_curt06"
+        Me.DataGridViewTextBoxColumn32.HeaderText = "c_curt06"
+        Me.DataGridViewTextBoxColumn32.Name = "DataGridViewTextBoxColumn32"
+        '
+        'DataGridViewTextBoxColumn33
+        '
+        Me.DataGridViewTextBoxColumn33.DataPropertyName = "c_curt07"
+        Me.DataGridViewTextBoxColumn33.HeaderText = "c_curt07"
+        Me.DataGridViewTextBoxColumn33.Name = "DataGridViewTextBoxColumn33"
+        '
+        'DataGridViewTextBoxColumn34
+        '
+        Me.DataGridViewTextBoxColumn34.DataPropertyName = "c_curt08"
+        Me.DataGridViewTextBoxColumn34.HeaderText = "c_curt08"
+        Me.DataGridViewTextBoxColumn34.Name = "DataGridViewTextBoxColumn34"
+        '
+        'DataGridViewTextBoxColumn35
+        '
+        Me.DataGridViewTextBoxColumn35.DataPropertyName = "c_curt09"
+        Me.DataGridViewTextBoxColumn35.HeaderText = "c_curt09"
+        Me.DataGridViewTextBoxColumn35.Name = "DataGridViewTextBoxColumn35"
+        '
+        'DataGridViewTextBoxColumn36
+        '
+        Me.DataGridViewTextBoxColumn36.DataPropertyName = "c_curt10"
+        Me.DataGridViewTextBoxColumn36.HeaderText = "c_curt10"
+        Me.DataGridViewTextBoxColumn36.Name = "DataGridViewTextBoxColumn36"
+        '
+        'DataGridViewTextBoxColumn37
+        '
+        Me.DataGridViewTextBoxColumn37.DataPropertyName = "c_curt11"
+        Me.DataGridViewTextBoxColumn37.HeaderText = "c_curt11"
+        Me.DataGridViewTextBoxColumn37.Name = "DataGridViewTextBoxColumn37"
+        '
+        'DataGridViewTextBoxColumn38
+        '
+        Me.DataGridViewTextBoxColumn38.DataPropertyName = "c_curt12"
+        Me.DataGridViewTextBoxColumn38.HeaderText = "c_curt12"
+        Me.DataGridViewTextBoxColumn38.Name = "DataGridViewTextBoxColumn38"
+        '
+        'DataGridViewTextBoxColumn39
+        '
+        Me.DataGridViewTextBoxColumn39.DataPropertyName = "c_curt13"
+        Me.DataGridViewTextBoxColumn39.HeaderText = "c_curt13"
+        Me.DataGridViewTextBoxColumn39.Name = "DataGridViewTextBoxColumn39"
+        '
+        'DataGridViewTextBoxColumn40
+        '
+        Me.DataGridViewTextBoxColumn40.DataPropertyName = "c_last01"
+        Me.DataGridViewTextBoxColumn40.HeaderText = "c_last01"
+        Me.DataGridViewTextBoxColumn40.Name = "DataGridViewTextBoxColumn40"
+        '
+        'DataGridViewTextBoxColumn41
+        '
+        Me.DataGridViewTextBoxColumn41.DataPropertyName = "c_last02"
+        Me.DataGridViewTextBoxColumn41.HeaderText = "c_last02"
+        Me.DataGridViewTextBoxColumn41.Name = "DataGridViewTextBoxColumn41"
+        '
+        'DataGridViewTextBoxColumn42
+        '
+        Me.DataGridViewTextBoxColumn42.DataPropertyName = "c_last03"
+        Me.DataGridViewTextBoxColumn42.HeaderText = "c_last03"
+        Me.DataGridViewTextBoxColumn42.Name = "DataGridViewTextBoxColumn42"
+        '
+        'DataGridViewTextBoxColumn43
+        '
+        Me.DataGridViewTextBoxColumn43.DataPropertyName = "c_last04"
+        Me.DataGridViewTextBoxColumn43.HeaderText = "c_last04"
+        Me.DataGridViewTextBoxColumn43.Name = "DataGridViewTextBoxColumn43"
+        '
+        'DataGridViewTextBoxColumn44
+        '
+        Me.DataGridViewTextBoxColumn44.DataPropertyName = "c_last05"
+        Me.DataGridViewTextBoxColumn44.HeaderText = "c_last05"
+        Me.DataGridViewTextBoxColumn44.Name = "DataGridViewTextBoxColumn44"
+        '
+        'DataGridViewTextBoxColumn45
+        '
+        Me.DataGridViewTextBoxColumn45.DataPropertyName = "c_last06"
+        Me.DataGridViewTextBoxColumn45.HeaderText = "c_last06"
+        Me.DataGridViewTextBoxColumn45.Name = "DataGridViewTextBoxColumn45"
+        '
+        'DataGridViewTextBoxColumn46
+        '
+        Me.DataGridViewTextBoxColumn46.DataPropertyName = "c_last07"
+        Me.DataGridViewTextBoxColumn46.HeaderText = "c_last07"
+        Me.DataGridViewTextBoxColumn46.Name = "DataGridViewTextBoxColumn46"
+        '
+        'DataGridViewTextBoxColumn47
+        '
+        Me.DataGridViewTextBoxColumn47.DataPropertyName = "c_last08"
+        Me.DataGridViewTextBoxColumn47.HeaderText = "c_last08"
+        Me.DataGridViewTextBoxColumn47.Name = "DataGridViewTextBoxColumn47"
+        '
+        'DataGridViewTextBoxColumn48
+        '
+        Me.DataGridViewTextBoxColumn48.DataPropertyName = "c_last09"
+        Me.DataGridViewTextBoxColumn48.HeaderText = "c_last09"
+        Me.DataGridViewTextBoxColumn48.Name = "DataGridViewTextBoxColumn48"
+        '
+        'DataGridViewTextBoxColumn49
+        '
+        Me.DataGridViewTextBoxColumn49.DataPropertyName = "c_last10"
+        Me.DataGridViewTextBoxColumn49.HeaderText = "c_last10"
+        Me.DataGridViewTextBoxColumn49.Name = "DataGridViewTextBoxColumn49"
+        '
+        'DataGridViewTextBoxColumn50
+        '
+        Me.DataGridViewTextBoxColumn50.DataPropertyName = "c_last11"
+        Me.DataGridViewTextBoxColumn50.HeaderText = "c_last11"
+        Me.DataGridViewTextBoxColumn50.Name = "DataGridViewTextBoxColumn50"
+        '
+        'DataGridViewTextBoxColumn51
+        '
+        Me.DataGridViewTextBoxColumn51.DataPropertyName = "c_last12"
+        Me.DataGridViewTextBoxColumn51.HeaderText = "c_last12"
+        Me.DataGridViewTextBoxColumn51.Name = "DataGridViewTextBoxColumn51"
+        '
+        'DataGridViewTextBoxColumn52
+        '
+        Me.DataGridViewTextBoxColumn52.DataPropertyName = "c_prev01"
+        Me.DataGridViewTextBoxColumn52.HeaderText = "c_prev01"
+        Me.DataGridViewTextBoxColumn52.Name = "DataGridViewTextBoxColumn52"
+        '
+        'DataGridViewTextBoxColumn53
+        '
+        Me.DataGridViewTextBoxColumn53.DataPropertyName = "c_prev02"
+        Me.DataGridViewTextBoxColumn53.HeaderText = "c_prev02"
+        Me.DataGridViewTextBoxColumn53.Name = "DataGridViewTextBoxColumn53"
+        '
+        'DataGridViewTextBoxColumn54
+        '
+        Me.DataGridViewTextBoxColumn54.DataPropertyName = "c_prev03"
+        Me.DataGridViewTextBoxColumn54.HeaderText = "c_prev03"
+        Me.DataGridViewTextBoxColumn54.Name = "DataGridViewTextBoxColumn54"
+        '
+        'DataGridViewTextBoxColumn55
+        '
+        Me.DataGridViewTextBoxColumn55.DataPropertyName = "c_prev04"
+        Me.DataGridViewTextBoxColumn55.HeaderText = "c_prev04"
+        Me.DataGridViewTextBoxColumn55.Name = "DataGridViewTextBoxColumn55"
+        '
+        'DataGridViewTextBoxColumn56
+        '
+        Me.DataGridViewTextBoxColumn56.DataPropertyName = "c_prev05"
+        Me.DataGridViewTextBoxColumn56.HeaderText = "c_prev05"
+        Me.DataGridViewTextBoxColumn56.Name = "DataGridViewTextBoxColumn56"
+        '
+        'DataGridViewTextBoxColumn57
+        '
+        Me.DataGridViewTextBoxColumn57.DataPropertyName = "c_prev06"
+        Me.DataGridViewTextBoxColumn57.HeaderText = "c_prev06"
+        Me.DataGridViewTextBoxColumn57.Name = "DataGridViewTextBoxColumn57"
+        '
+        'DataGridViewTextBoxColumn58
+        '
+        Me.DataGridViewTextBoxColumn58.DataPropertyName = "c_prev07"
+        Me.DataGridViewTextBoxColumn58.HeaderText = "c_prev07"
+        Me.DataGridViewTextBoxColumn58.Name = "DataGridViewTextBoxColumn58"
+        '
+        'DataGridViewTextBoxColumn59
+        '
+        Me.DataGridViewTextBoxColumn59.DataPropertyName = "c_prev08"
+        Me.DataGridViewTextBoxColumn59.HeaderText = "c_prev08"
+        Me.DataGridViewTextBoxColumn59.Name = "DataGridViewTextBoxColumn59"
+        '
+        'DataGridViewTextBoxColumn60
+        '
+        Me.DataGridViewTextBoxColumn60.DataPropertyName = "c_prev09"
+        Me.DataGridViewTextBoxColumn60.HeaderText = "c_prev09"
+        Me.DataGridViewTextBoxColumn60.Name = "DataGridViewTextBoxColumn60"
+        '
+        'DataGridViewTextBoxColumn61
+        '
+        Me.DataGridViewTextBoxColumn61.DataPropertyName = "c_prev10"
+        Me.DataGridViewTextBoxColumn61.HeaderText = "c_prev10"
+        Me.DataGridViewTextBoxColumn61.Name = "DataGridViewTextBoxColumn61"
+        '
+        'DataGridViewTextBoxColumn62
+        '
+        Me.DataGridViewTextBoxColumn62.DataPropertyName = "c_prev11"
+        Me.DataGridViewTextBoxColumn62.HeaderText = "c_prev11"
+        Me.DataGridViewTextBoxColumn62.Name = "DataGridViewTextBoxColumn62"
+        '
+        'DataGridViewTextBoxColumn63
+        '
+        Me.DataGridViewTextBoxColumn63.DataPropertyName = "c_prev12"
+        Me.DataGridViewTextBoxColumn63.HeaderText = "c_prev12"
+        Me.DataGridViewTextBoxColumn63.Name = "DataGridViewTextBoxColumn63"
+        '
+        'DataGridViewTextBoxColumn64
+        '
+        Me.DataGridViewTextBoxColumn64.DataPropertyName = "c_discclass"
+        Me.DataGridViewTextBoxColumn64.HeaderText = "c_discclass"
+        Me.DataGridViewTextBoxColumn64.Name = "DataGridViewTextBoxColumn64"
+        '
+        'DataGridViewTextBoxColumn65
+        '
+        Me.DataGridViewTextBoxColumn65.DataPropertyName = "c_ctlock"
+        Me.DataGridViewTextBoxColumn65.HeaderText = "c_ctlock"
+        Me.DataGridViewTextBoxColumn65.Name = "DataGridViewTextBoxColumn65"
+        '
+        'DataGridViewCheckBoxColumn2
+        '
+        Me.DataGridViewCheckBoxColumn2.DataPropertyName = "c_salestax"
+        Me.DataGridViewCheckBoxColumn2.HeaderText = "c_salestax"
+        Me.DataGridViewCheckBoxColumn2.Name = "DataGridViewCheckBoxColumn2"
+        '
+        'DataGridViewCheckBoxColumn3
+        '
+        Me.DataGridViewCheckBoxColumn3.DataPropertyName = "c_taxitem"
+        Me.DataGridViewCheckBoxColumn3.HeaderText = "c_taxitem"
+        Me.DataGridViewCheckBoxColumn3.Name = "DataGridViewCheckBoxColumn3"
+        '
+        'DataGridViewCheckBoxColumn4
+        '
+        Me.DataGridViewCheckBoxColumn4.DataPropertyName = "c_prtstate"
+        Me.DataGridViewCheckBoxColumn4.HeaderText = "c_prtstate"
+        Me.DataGridViewCheckBoxColumn4.Name = "DataGridViewCheckBoxColumn4"
+        '
+        'DataGridViewTextBoxColumn66
+        '
+        Me.DataGridViewTextBoxColumn66.DataPropertyName = "c_crdlimit"
+        Me.DataGridViewTextBoxColumn66.HeaderText = "c_crdlimit"
+        Me.DataGridViewTextBoxColumn66.Name = "DataGridViewTextBoxColumn66"
+        '
+        'DataGridViewCheckBoxColumn5
+        '
+        Me.DataGridViewCheckBoxColumn5.DataPropertyName = "c_crdalert"
+        Me.DataGridViewCheckBoxColumn5.HeaderText = "c_crdalert"
+        Me.DataGridViewCheckBoxColumn5.Name = "DataGridViewCheckBoxColumn5"
+        '
+        'DataGridViewCheckBoxColumn6
+        '
+        Me.DataGridViewCheckBoxColumn6.DataPropertyName = "c_autoalert"
+        Me.DataGridViewCheckBoxColumn6.HeaderText = "c_autoalert"
+        Me.DataGridViewCheckBoxColumn6.Name = "DataGridViewCheckBoxColumn6"
+        '
+        'DataGridViewCheckBoxColumn7
+        '
+        Me.DataGridViewCheckBoxColumn7.DataPropertyName = "c_lockalert"
+        Me.DataGridViewCheckBoxColumn7.HeaderText = "c_lockalert"
+        Me.DataGridViewCheckBoxColumn7.Name = "DataGridViewCheckBoxColumn7"
+        '
+        'DataGridViewTextBoxColumn67
+        '
+        Me.DataGridViewTextBoxColumn67.DataPropertyName = "c_holddays"
+        Me.DataGridViewTextBoxColumn67.HeaderText = "c_holddays"
+        Me.DataGridViewTextBoxColumn67.Name = "DataGridViewTextBoxColumn67"
+        '
+        'DataGridViewTextBoxColumn68
+        '
+        Me.DataGridViewTextBoxColumn68.DataPropertyName = "c_balalert"
+        Me.DataGridViewTextBoxColumn68.HeaderText = "c_balalert"
+        Me.DataGridViewTextBoxColumn68.Name = "DataGridViewTextBoxColumn68"
+        '
+        'DataGridViewTextBoxColumn69
+        '
+        Me.DataGridViewTextBoxColumn69.DataPropertyName = "c_baldays"
+        Me.DataGridViewTextBoxColumn69.HeaderText = "c_baldays"
+        Me.DataGridViewTextBoxColumn69.Name = "DataGridViewTextBoxColumn69"
+        '
+        'DataGridViewCheckBoxColumn8
+        '
+        Me.DataGridViewCheckBoxColumn8.DataPropertyName = "c_colnotice"
+        Me.DataGridViewCheckBoxColumn8.HeaderText = "c_colnotice"
+        Me.DataGridViewCheckBoxColumn8.Name = "DataGridViewCheckBoxColumn8"
+        '
+        'DataGridViewTextBoxColumn70
+        '
+        Me.DataGridViewTextBoxColumn70.DataPropertyName = "c_colamt"
+        Me.DataGridViewTextBoxColumn70.HeaderText = "c_colamt"
+        Me.DataGridViewTextBoxColumn70.Name = "DataGridViewTextBoxColumn70"
+        '
+        'DataGridViewTextBoxColumn71
+        '
+        Me.DataGridViewTextBoxColumn71.DataPropertyName = "c_source"
+        Me.DataGridViewTextBoxColumn71.HeaderText = "c_source"
+        Me.DataGridViewTextBoxColumn71.Name = "DataGridViewTextBoxColumn71"
+        '
+        'DataGridViewTextBoxColumn72
+        '
+        Me.DataGridViewTextBoxColumn72.DataPropertyName = "c_title"
+        Me.DataGridViewTextBoxColumn72.HeaderText = "c_title"
+        Me.DataGridViewTextBoxColumn72.Name = "DataGridViewTextBoxColumn72"
+        '
+        'DataGridViewTextBoxColumn73
+        '
+        Me.DataGridViewTextBoxColumn73.DataPropertyName = "c_misc1"
+        Me.DataGridViewTextBoxColumn73.HeaderText = "c_misc1"
+        Me.DataGridViewTextBoxColumn73.Name = "DataGridViewTextBoxColumn73"
+        '
+        'DataGridViewTextBoxColumn74
+        '
+        Me.DataGridViewTextBoxColumn74.DataPropertyName = "c_misc2"
+        Me.DataGridViewTextBoxColumn74.HeaderText = "c_misc2"
+        Me.DataGridViewTextBoxColumn74.Name = "DataGridViewTextBoxColumn74"
+        '
+        'DataGridViewTextBoxColumn75
+        '
+        Me.DataGridViewTextBoxColumn75.DataPropertyName = "c_misc3"
+        Me.DataGridViewTextBoxColumn75.HeaderText = "c_misc3"
+        Me.DataGridViewTextBoxColumn75.Name = "DataGridViewTextBoxColumn75"
+        '
+        'DataGridViewTextBoxColumn76
+        '
+        Me.DataGridViewTextBoxColumn76.DataPropertyName = "c_misc4"
+        Me.DataGridViewTextBoxColumn76.HeaderText = "c_misc4"
+        Me.DataGridViewTextBoxColumn76.Name = "DataGridViewTextBoxColumn76"
+        '
+        'DataGridViewTextBoxColumn77
+        '
+        Me.DataGridViewTextBoxColumn77.DataPropertyName = "c_misc5"
+        Me.DataGridViewTextBoxColumn77.HeaderText = "c_misc5"
+        Me.DataGridViewTextBoxColumn77.Name = "DataGridViewTextBoxColumn77"
+        '
+        'DataGridViewCheckBoxColumn9
+        '
+        Me.DataGridViewCheckBoxColumn9.DataPropertyName = "c_maillist"
+        Me.DataGridViewCheckBoxColumn9.HeaderText = "c_maillist"
+        Me.DataGridViewCheckBoxColumn9.Name = "DataGridViewCheckBoxColumn9"
+        '
+        'DataGridViewTextBoxColumn78
+        '
+        Me.DataGridViewTextBoxColumn78.DataPropertyName = "c_mailname"
+        Me.DataGridViewTextBoxColumn78.HeaderText = "c_mailname"
+        Me.DataGridViewTextBoxColumn78.Name = "DataGridViewTextBoxColumn78"
+        '
+        'DataGridViewCheckBoxColumn10
+        '
+        Me.DataGridViewCheckBoxColumn10.DataPropertyName = "c_mailinv"
+        Me.DataGridViewCheckBoxColumn10.HeaderText = "c_mailinv"
+        Me.DataGridViewCheckBoxColumn10.Name = "DataGridViewCheckBoxColumn10"
+        '
+        'DataGridViewCheckBoxColumn11
+        '
+        Me.DataGridViewCheckBoxColumn11.DataPropertyName = "c_faxinv"
+        Me.DataGridViewCheckBoxColumn11.HeaderText = "c_faxinv"
+        Me.DataGridViewCheckBoxColumn11.Name = "DataGridViewCheckBoxColumn11"
+        '
+        'DataGridViewCheckBoxColumn12
+        '
+        Me.DataGridViewCheckBoxColumn12.DataPropertyName = "c_emailstm"
+        Me.DataGridViewCheckBoxColumn12.HeaderText = "c_emailstm"
+        Me.DataGridViewCheckBoxColumn12.Name = "DataGridViewCheckBoxColumn12"
+        '
+        'DataGridViewCheckBoxColumn13
+        '
+        Me.DataGridViewCheckBoxColumn13.DataPropertyName = "c_emailinv"
+        Me.DataGridViewCheckBoxColumn13.HeaderText = "c_emailinv"
+        Me.DataGridViewCheckBoxColumn13.Name = "DataGridViewCheckBoxColumn13"
+        '
+        'DataGridViewCheckBoxColumn14
+        '
+        Me.DataGridViewCheckBoxColumn14.DataPropertyName = "c_emaillist"
+        Me.DataGridViewCheckBoxColumn14.HeaderText = "c_emaillist"
+        Me.DataGridViewCheckBoxColumn14.Name = "DataGridViewCheckBoxColumn14"
+        '
+        'DataGridViewTextBoxColumn79
+        '
+        Me.DataGridViewTextBoxColumn79.DataPropertyName = "c_lstsync"
+        Me.DataGridViewTextBoxColumn79.HeaderText = "c_lstsync"
+        Me.DataGridViewTextBoxColumn79.Name = "DataGridViewTextBoxColumn79"
+        '
+        'ShipToDataGridView
+        '
+        Me.ShipToDataGridView.AllowUserToAddRows = False
+        Me.ShipToDataGridView.AllowUserToResizeRows = False
+        Me.ShipToDataGridView.AutoGenerateColumns = False
+        Me.ShipToDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.ShipToDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn80, Me.DataGridViewTextBoxColumn81, Me.DataGridViewTextBoxColumn82, Me.DataGridViewTextBoxColumn83, Me.DataGridViewTextBoxColumn84, Me.DataGridViewTextBoxColumn85, Me.DataGridViewTextBoxColumn86, Me.DataGridViewTextBoxColumn87, Me.DataGridViewTextBoxColumn88, Me.DataGridViewTextBoxColumn89, Me.DataGridViewTextBoxColumn90, Me.DataGridViewTextBoxColumn91, Me.DataGridViewTextBoxColumn92, Me.DataGridViewTextBoxColumn93, Me.DataGridViewTextBoxColumn94, Me.DataGridViewTextBoxColumn95, Me.DataGridViewTextBoxColumn96, Me.DataGridViewTextBoxColumn97, Me.DataGridViewTextBoxColumn98, Me.DataGridViewTextBoxColumn99, Me.DataGridViewTextBoxColumn100, Me.DataGridViewTextBoxColumn101, Me.DataGridViewTextBoxColumn102, Me.DataGridViewTextBoxColumn103, Me.DataGridViewTextBoxColumn104, Me.DataGridViewCheckBoxColumn15, Me.DataGridViewTextBoxColumn105, Me.DataGridViewTextBoxColumn106, Me.DataGridViewTextBoxColumn107, Me.DataGridViewTextBoxColumn108, Me.DataGridViewTextBoxColumn109, Me.DataGridViewTextBoxColumn110, Me.DataGridViewTextBoxColumn111, Me.DataGridViewTextBoxColumn112, Me.DataGridViewTextBoxColumn113, Me.DataGridViewTextBoxColumn114, Me.DataGridViewTextBoxColumn115, Me.DataGridViewTextBoxColumn116, Me.DataGridViewTextBoxColumn117, Me.DataGridViewTextBoxColumn118, Me.DataGridViewTextBoxColumn119, Me.DataGridViewTextBoxColumn120, Me.DataGridViewTextBoxColumn121, Me.DataGridViewTextBoxColumn122, Me.DataGridViewTextBoxColumn123, Me.DataGridViewTextBoxColumn124, Me.DataGridViewTextBoxColumn125, Me.DataGridViewTextBoxColumn126, Me.DataGridViewTextBoxColumn127, Me.DataGridViewCheckBoxColumn16, Me.DataGridViewTextBoxColumn128, Me.DataGridViewCheckBoxColumn17, Me.DataGridViewTextBoxColumn129, Me.DataGridViewTextBoxColumn130, Me.DataGridViewTextBoxColumn131, Me.DataGridViewTextBoxColumn132, Me.DataGridViewCheckBoxColumn18, Me.DataGridViewCheckBoxColumn19, Me.DataGridViewCheckBoxColumn20, Me.DataGridViewCheckBoxColumn21, Me.DataGridViewCheckBoxColumn22, Me.DataGridViewCheckBoxColumn23, Me.DataGridViewCheckBoxColumn24, Me.DataGridViewCheckBoxColumn25, Me.DataGridViewCheckBoxColumn26, Me.DataGridViewCheckBoxColumn27, Me.DataGridViewTextBoxColumn133})
+        Me.ShipToDataGridView.DataSource = Me.ShipToBindingSourceLive
+        Me.ShipToDataGridView.Location = New System.Drawing.Point(14, 318)
+        Me.ShipToDataGridView.Name = "ShipToDataGridView"
+        Me.ShipToDataGridView.RowHeadersWidth = 20
+        Me.ShipToDataGridView.Size = New System.Drawing.Size(858, 220)
+        Me.ShipToDataGridView.TabIndex = 30
+        '
+        'DataGridViewTextBoxColumn80
+        '
+        Me.DataGridViewTextBoxColumn80.DataPropertyName = "c_shipno"
+        Me.DataGridViewTextBoxColumn80.HeaderText = "c_shipno"
+        Me.DataGridViewTextBoxColumn80.Name = "DataGridViewTextBoxColumn80"
+        '
+        'DataGridViewTextBoxColumn81
+        '
+        Me.DataGridViewTextBoxColumn81.DataPropertyName = "c_custno"
+        Me.DataGridViewTextBoxColumn81.HeaderText = "c_custno"
+        Me.DataGridViewTextBoxColumn81.Name = "DataGridViewTextBoxColumn81"
+        '
+        'DataGridViewTextBoxColumn82
+        '
+        Me.DataGridViewTextBoxColumn82.DataPropertyName = "c_company"
+        Me.DataGridViewTextBoxColumn82.HeaderText = "c_company"
+        Me.DataGridViewTextBoxColumn82.Name = "DataGridViewTextBoxColumn82"
+        '
+        'DataGridViewTextBoxColumn83
+        '
+        Me.DataGridViewTextBoxColumn83.DataPropertyName = "c_addr1"
+        Me.DataGridViewTextBoxColumn83.HeaderText = "c_addr1"
+        Me.DataGridViewTextBoxColumn83.Name = "DataGridViewTextBoxColumn83"
+        '
+        'DataGridViewTextBoxColumn84
+        '
+        Me.DataGridViewTextBoxColumn84.DataPropertyName = "c_addr2"
+        Me.DataGridViewTextBoxColumn84.HeaderText = "c_addr2"
+        Me.DataGridViewTextBoxColumn84.Name = "DataGridViewTextBoxColumn84"
+        '
+        'DataGridViewTextBoxColumn85
+        '
+        Me.DataGridViewTextBoxColumn85.DataPropertyName = "c_addr3"
+        Me.DataGridViewTextBoxColumn85.HeaderText = "c_addr3"
+        Me.DataGridViewTextBoxColumn85.Name = "DataGridViewTextBoxColumn85"
+        '
+        'DataGridViewTextBoxColumn86
+        '
+        Me.DataGridViewTextBoxColumn86.DataPropertyName = "c_addr4"
+        Me.DataGridViewTextBoxColumn86.HeaderText = "c_addr4"
+        Me.DataGridViewTextBoxColumn86.Name = "DataGridViewTextBoxColumn86"
+        '
+        'DataGridViewTextBoxColumn87
+        '
+        Me.DataGridViewTextBoxColumn87.DataPropertyName = "c_city"
+        Me.DataGridViewTextBoxColumn87.HeaderText = "c_city"
+        Me.DataGridViewTextBoxColumn87.Name = "DataGridViewTextBoxColumn87"
+        '
+        'DataGridViewTextBoxColumn88
+        '
+        Me.DataGridViewTextBoxColumn88.DataPropertyName = "c_state"
+        Me.DataGridViewTextBoxColumn88.HeaderText = "c_state"
+        Me.DataGridViewTextBoxColumn88.Name = "DataGridViewTextBoxColumn88"
+        '
+        'DataGridViewTextBoxColumn89
+        '
+        Me.DataGridViewTextBoxColumn89.DataPropertyName = "c_zip"
+        Me.DataGridViewTextBoxColumn89.HeaderText = "c_zip"
+        Me.DataGridViewTextBoxColumn89.Name = "DataGridViewTextBoxColumn89"
+        '
+        'DataGridViewTextBoxColumn90
+        '
+        Me.DataGridViewTextBoxColumn90.DataPropertyName = "c_contact"
+        Me.DataGridViewTextBoxColumn90.HeaderText = "c_contact"
+        Me.DataGridViewTextBoxColumn90.Name = "DataGridViewTextBoxColumn90"
+        '
+        'DataGridViewTextBoxColumn91
+        '
+        Me.DataGridViewTextBoxColumn91.DataPropertyName = "c_locphone"
+        Me.DataGridViewTextBoxColumn91.HeaderText = "c_locphone"
+        Me.DataGridViewTextBoxColumn91.Name = "DataGridViewTextBoxColumn91"
+        '
+        'DataGridViewTextBoxColumn92
+        '
+        Me.DataGridViewTextBoxColumn92.DataPropertyName = "c_tolphone"
+        Me.DataGridViewTextBoxColumn92.HeaderText = "c_tolphone"
+        Me.DataGridViewTextBoxColumn92.Name = "DataGridViewTextBoxColumn92"
+        '
+        'DataGridViewTextBoxColumn93
+        '
+        Me.DataGridViewTextBoxColumn93.DataPropertyName = "c_locfaxphone"
+        Me.DataGridViewTextBoxColumn93.HeaderText = "c_locfaxphone"
+        Me.DataGridViewTextBoxColumn93.Name = "DataGridViewTextBoxColumn93"
+        '
+        'DataGridViewTextBoxColumn94
+        '
+        Me.DataGridViewTextBoxColumn94.DataPropertyName = "c_mobilephone"
+        Me.DataGridViewTextBoxColumn94.HeaderText = "c_mobilephone"
+        Me.DataGridViewTextBoxColumn94.Name = "DataGridViewTextBoxColumn94"
+        '
+        'DataGridViewTextBoxColumn95
+        '
+        Me.DataGridViewTextBoxColumn95.DataPropertyName = "c_website"
+        Me.DataGridViewTextBoxColumn95.HeaderText = "c_website"
+        Me.DataGridViewTextBoxColumn95.Name = "DataGridViewTextBoxColumn95"
+        '
+        'DataGridViewTextBoxColumn96
+        '
+        Me.DataGridViewTextBoxColumn96.DataPropertyName = "c_email"
+        Me.DataGridViewTextBoxColumn96.HeaderText = "c_email"
+        Me.DataGridViewTextBoxColumn96.Name = "DataGridViewTextBoxColumn96"
+        '
+        'DataGridViewTextBoxColumn97
+        '
+        Me.DataGridViewTextBoxColumn97.DataPropertyName = "c_comt1"
+        Me.DataGridViewTextBoxColumn97.HeaderText = "c_comt1"
+        Me.DataGridViewTextBoxColumn97.Name = "DataGridViewTextBoxColumn97"
+        '
+        'DataGridViewTextBoxColumn98
+        '
+        Me.DataGridViewTextBoxColumn98.DataPropertyName = "c_comt2"
+        Me.DataGridViewTextBoxColumn98.HeaderText = "c_comt2"
+        Me.DataGridViewTextBoxColumn98.Name = "DataGridViewTextBoxColumn98"
+        '
+        'DataGridViewTextBoxColumn99
+        '
+        Me.DataGridViewTextBoxColumn99.DataPropertyName = "c_comt3"
+        Me.DataGridViewTextBoxColumn99.HeaderText = "c_comt3"
+        Me.DataGridViewTextBoxColumn99.Name = "DataGridViewTextBoxColumn99"
+        '
+        'DataGridViewTextBoxColumn100
+        '
+        Me.DataGridViewTextBoxColumn100.DataPropertyName = "c_class"
+        Me.DataGridViewTextBoxColumn100.HeaderText = "c_class"
+        Me.DataGridViewTextBoxColumn100.Name = "DataGridViewTextBoxColumn100"
+        '
+        'DataGridViewTextBoxColumn101
+        '
+        Me.DataGridViewTextBoxColumn101.DataPropertyName = "c_hotnotes"
+        Me.DataGridViewTextBoxColumn101.HeaderText = "c_hotnotes"
+        Me.DataGridViewTextBoxColumn101.Name = "DataGridViewTextBoxColumn101"
+        '
+        'DataGridViewTextBoxColumn102
+        '
+        Me.DataGridViewTextBoxColumn102.DataPropertyName = "c_dteadded"
+        Me.DataGridViewTextBoxColumn102.HeaderText = "c_dteadded"
+        Me.DataGridViewTextBoxColumn102.Name = "DataGridViewTextBoxColumn102"
+        '
+        'DataGridViewTextBoxColumn103
+        '
+        Me.DataGridViewTextBoxColumn103.DataPropertyName = "c_dteupdated"
+        Me.DataGridViewTextBoxColumn103.HeaderText = "c_dteupdated"
+        Me.DataGridViewTextBoxColumn103.Name = "DataGridViewTextBoxColumn103"
+        '
+        'DataGridViewTextBoxColumn104
+        '
+        Me.DataGridViewTextBoxColumn104.DataPropertyName = "c_selname"
+        Me.DataGridViewTextBoxColumn104.HeaderText = "c_selname"
+        Me.DataGridViewTextBoxColumn104.Name = "DataGridViewTextBoxColumn104"
+        '
+        'DataGridViewCheckBoxColumn15
+        '
+        Me.DataGridViewCheckBoxColumn15.DataPropertyName = "c_active"
+        Me.DataGridViewCheckBoxColumn15.HeaderText = "c_active"
+        Me.DataGridViewCheckBoxColumn15.Name = "DataGridViewCheckBoxColumn15"
+        '
+        'DataGridViewTextBoxColumn105
+        '
+        Me.DataGridViewTextBoxColumn105.DataPropertyName = "c_route1"
+        Me.DataGridViewTextBoxColumn105.HeaderText = "c_route1"
+        Me.DataGridViewTextBoxColumn105.Name = "DataGridViewTextBoxColumn105"
+        '
+        'DataGridViewTextBoxColumn106
+        '
+        Me.DataGridViewTextBoxColumn106.DataPropertyName = "c_route2"
+        Me.DataGridViewTextBoxColumn106.HeaderText = "c_route2"
+        Me.DataGridViewTextBoxColumn106.Name = "DataGridViewTextBoxColumn106"
+        '
+        'DataGridViewTextBoxColumn107
+        '
+        Me.DataGridViewTextBoxColumn107.DataPropertyName = "c_route3"
+        Me.DataGridViewTextBoxColumn107.HeaderText = "c_route3"
+        Me.DataGridViewTextBoxColumn107.Name = "DataGridViewTextBoxColumn107"
+        '
+        'DataGridViewTextBoxColumn108
+        '
+        Me.DataGridViewTextBoxColumn108.DataPropertyName = "c_route4"
+        Me.DataGridViewTextBoxColumn108.HeaderText = "c_route4"
+        Me.DataGridViewTextBoxColumn108.Name = "DataGridViewTextBoxColumn108"
+        '
+        'DataGridViewTextBoxColumn109
+        '
+        Me.DataGridViewTextBoxColumn109.DataPropertyName = "c_route5"
+        Me.DataGridViewTextBoxColumn109.HeaderText = "c_route5"
+        Me.DataGridViewTextBoxColumn109.Name = "DataGridViewTextBoxColumn109"
+        '
+        'DataGridViewTextBoxColumn110
+        '
+        Me.DataGridViewTextBoxColumn110.DataPropertyName = "c_terrcode"
+        Me.DataGridViewTextBoxColumn110.HeaderText = "c_terrcode"
+        Me.DataGridViewTextBoxColumn110.Name = "DataGridViewTextBoxColumn110"
+        '
+        'DataGridViewTextBoxColumn111
+        '
+        Me.DataGridViewTextBoxColumn111.DataPropertyName = "c_taxcode"
+        Me.DataGridViewTextBoxColumn111.HeaderText = "c_taxcode"
+        Me.DataGridViewTextBoxColumn111.Name = "DataGridViewTextBoxColumn111"
+        '
+        'DataGridViewTextBoxColumn112
+        '
+        Me.DataGridViewTextBoxColumn112.DataPropertyName = "c_shipvia"
+        Me.DataGridViewTextBoxColumn112.HeaderText = "c_shipvia"
+        Me.DataGridViewTextBoxColumn112.Name = "DataGridViewTextBoxColumn112"
+        '
+        'DataGridViewTextBoxColumn113
+        '
+        Me.DataGridViewTextBoxColumn113.DataPropertyName = "c_owner"
+        Me.DataGridViewTextBoxColumn113.HeaderText = "c_owner"
+        Me.DataGridViewTextBoxColumn113.Name = "DataGridViewTextBoxColumn113"
+        '
+        'DataGridViewTextBoxColumn114
+        '
+        Me.DataGridViewTextBoxColumn114.DataPropertyName = "c_manager"
+        Me.DataGridViewTextBoxColumn114.HeaderText = "c_manager"
+        Me.DataGridViewTextBoxColumn114.Name = "DataGridViewTextBoxColumn114"
+        '
+        'DataGridViewTextBoxColumn115
+        '
+        Me.DataGridViewTextBoxColumn115.DataPropertyName = "c_framer"
+        Me.DataGridViewTextBoxColumn115.HeaderText = "c_framer"
+        Me.DataGridViewTextBoxColumn115.Name = "DataGridViewTextBoxColumn115"
+        '
+        'DataGridViewTextBoxColumn116
+        '
+        Me.DataGridViewTextBoxColumn116.DataPropertyName = "c_other"
+        Me.DataGridViewTextBoxColumn116.HeaderText = "c_other"
+        Me.DataGridViewTextBoxColumn116.Name = "DataGridViewTextBoxColumn116"
+        '
+        'DataGridViewTextBoxColumn117
+        '
+        Me.DataGridViewTextBoxColumn117.DataPropertyName = "c_bushours"
+        Me.DataGridViewTextBoxColumn117.HeaderText = "c_bushours"
+        Me.DataGridViewTextBoxColumn117.Name = "DataGridViewTextBoxColumn117"
+        '
+        'DataGridViewTextBoxColumn118
+        '
+        Me.DataGridViewTextBoxColumn118.DataPropertyName = "c_note"
+        Me.DataGridViewTextBoxColumn118.HeaderText = "c_note"
+        Me.DataGridViewTextBoxColumn118.Name = "DataGridViewTextBoxColumn118"
+        '
+        'DataGridViewTextBoxColumn119
+        '
+        Me.DataGridViewTextBoxColumn119.DataPropertyName = "c_weekinc"
+        Me.DataGridViewTextBoxColumn119.HeaderText = "c_weekinc"
+        Me.DataGridViewTextBoxColumn119.Name = "DataGridViewTextBoxColumn119"
+        '
+        'DataGridViewTextBoxColumn120
+        '
+        Me.DataGridViewTextBoxColumn120.DataPropertyName = "c_ncdate"
+        Me.DataGridViewTextBoxColumn120.HeaderText = "c_ncdate"
+        Me.DataGridViewTextBoxColumn120.Name = "DataGridViewTextBoxColumn120"
+        '
+        'DataGridViewTextBoxColumn121
+        '
+        Me.DataGridViewTextBoxColumn121.DataPropertyName = "c_lcdate"
+        Me.DataGridViewTextBoxColumn121.HeaderText = "c_lcdate"
+        Me.DataGridViewTextBoxColumn121.Name = "DataGridViewTextBoxColumn121"
+        '
+        'DataGridViewTextBoxColumn122
+        '
+        Me.DataGridViewTextBoxColumn122.DataPropertyName = "c_mapcode"
+        Me.DataGridViewTextBoxColumn122.HeaderText = "c_mapcode"
+        Me.DataGridViewTextBoxColumn122.Name = "DataGridViewTextBoxColumn122"
+        '
+        'DataGridViewTextBoxColumn123
+        '
+        Me.DataGridViewTextBoxColumn123.DataPropertyName = "c_misc1"
+        Me.DataGridViewTextBoxColumn123.HeaderText = "c_misc1"
+        Me.DataGridViewTextBoxColumn123.Name = "DataGridViewTextBoxColumn123"
+        '
+        'DataGridViewTextBoxColumn124
+        '
+        Me.DataGridViewTextBoxColumn124.DataPropertyName = "c_misc2"
+        Me.DataGridViewTextBoxColumn124.HeaderText = "c_misc2"
+        Me.DataGridViewTextBoxColumn124.Name = "DataGridViewTextBoxColumn124"
+        '
+        'DataGridViewTextBoxColumn125
+        '
+        Me.DataGridViewTextBoxColumn125.DataPropertyName = "c_misc3"
+        Me.DataGridViewTextBoxColumn125.HeaderText = "c_misc3"
+        Me.DataGridViewTextBoxColumn125.Name = "DataGridViewTextBoxColumn125"
+        '
+        'DataGridViewTextBoxColumn126
+        '
+        Me.DataGridViewTextBoxColumn126.DataPropertyName = "c_misc4"
+        Me.DataGridViewTextBoxColumn126.HeaderText = "c_misc4"
+        Me.DataGridViewTextBoxColumn126.Name = "DataGridViewTextBoxColumn126"
+        '
+        'DataGridViewTextBoxColumn127
+        '
+        Me.DataGridViewTextBoxColumn127.DataPropertyName = "c_misc5"
+        Me.DataGridViewTextBoxColumn127.HeaderText = "c_misc5"
+        Me.DataGridViewTextBoxColumn127.Name = "DataGridViewTextBoxColumn127"
+        '
+        'DataGridViewCheckBoxColumn16
+        '
+        Me.DataGridViewCheckBoxColumn16.DataPropertyName = "c_maillist"
+        Me.DataGridViewCheckBoxColumn16.HeaderText = "c_maillist"
+        Me.DataGridViewCheckBoxColumn16.Name = "DataGridViewCheckBoxColumn16"
+        '
+        'DataGridViewTextBoxColumn128
+        '
+        Me.DataGridViewTextBoxColumn128.DataPropertyName = "c_mailname"
+        Me.DataGridViewTextBoxColumn128.HeaderText = "c_mailname"
+        Me.DataGridViewTextBoxColumn128.Name = "DataGridViewTextBoxColumn128"
+        '
+        'DataGridViewCheckBoxColumn17
+        '
+        Me.DataGridViewCheckBoxColumn17.DataPropertyName = "c_emaillist"
+        Me.DataGridViewCheckBoxColumn17.HeaderText = "c_emaillist"
+        Me.DataGridViewCheckBoxColumn17.Name = "DataGridViewCheckBoxColumn17"
+        '
+        'DataGridViewTextBoxColumn129
+        '
+        Me.DataGridViewTextBoxColumn129.DataPropertyName = "c_mdvendor"
+        Me.DataGridViewTextBoxColumn129.HeaderText = "c_mdvendor"
+        Me.DataGridViewTextBoxColumn129.Name = "DataGridViewTextBoxColumn129"
+        '
+        'DataGridViewTextBoxColumn130
+        '
+        Me.DataGridViewTextBoxColumn130.DataPropertyName = "c_glvendor"
+        Me.DataGridViewTextBoxColumn130.HeaderText = "c_glvendor"
+        Me.DataGridViewTextBoxColumn130.Name = "DataGridViewTextBoxColumn130"
+        '
+        'DataGridViewTextBoxColumn131
+        '
+        Me.DataGridViewTextBoxColumn131.DataPropertyName = "c_mbvendor"
+        Me.DataGridViewTextBoxColumn131.HeaderText = "c_mbvendor"
+        Me.DataGridViewTextBoxColumn131.Name = "DataGridViewTextBoxColumn131"
+        '
+        'DataGridViewTextBoxColumn132
+        '
+        Me.DataGridViewTextBoxColumn132.DataPropertyName = "c_fbvendor"
+        Me.DataGridViewTextBoxColumn132.HeaderText = "c_fbvendor"
+        Me.DataGridViewTextBoxColumn132.Name = "DataGridViewTextBoxColumn132"
+        '
+        'DataGridViewCheckBoxColumn18
+        '
+        Me.DataGridViewCheckBoxColumn18.DataPropertyName = "c_type1"
+        Me.DataGridViewCheckBoxColumn18.HeaderText = "c_type1"
+        Me.DataGridViewCheckBoxColumn18.Name = "DataGridViewCheckBoxColumn18"
+        '
+        'DataGridViewCheckBoxColumn19
+        '
+        Me.DataGridViewCheckBoxColumn19.DataPropertyName = "c_type2"
+        Me.DataGridViewCheckBoxColumn19.HeaderText = "c_type2"
+        Me.DataGridViewCheckBoxColumn19.Name = "DataGridViewCheckBoxColumn19"
+        '
+        'DataGridViewCheckBoxColumn20
+        '
+        Me.DataGridViewCheckBoxColumn20.DataPropertyName = "c_type3"
+        Me.DataGridViewCheckBoxColumn20.HeaderText = "c_type3"
+        Me.DataGridViewCheckBoxColumn20.Name = "DataGridViewCheckBoxColumn20"
+        '
+        'DataGridViewCheckBoxColumn21
+        '
+        Me.DataGridViewCheckBoxColumn21.DataPropertyName = "c_type4"
+        Me.DataGridViewCheckBoxColumn21.HeaderText = "c_type4"
+        Me.DataGridViewCheckBoxColumn21.Name = "DataGridViewCheckBoxColumn21"
+        '
+        'DataGridViewCheckBoxColumn22
+        '
+        Me.DataGridViewCheckBoxColumn22.DataPropertyName = "c_type5"
+        Me.DataGridViewCheckBoxColumn22.HeaderText = "c_type5"
+        Me.DataGridViewCheckBoxColumn22.Name = "DataGridViewCheckBoxColumn22"
+        '
+        'DataGridViewCheckBoxColumn23
+        '
+        Me.DataGridViewCheckBoxColumn23.DataPropertyName = "c_type6"
+        Me.DataGridViewCheckBoxColumn23.HeaderText = "c_type6"
+        Me.DataGridViewCheckBoxColumn23.Name = "DataGridViewCheckBoxColumn23"
+        '
+        'DataGridViewCheckBoxColumn24
+        '
+        Me.DataGridViewCheckBoxColumn24.DataPropertyName = "c_type7"
+        Me.DataGridViewCheckBoxColumn24.HeaderText = "c_type7"
+        Me.DataGridViewCheckBoxColumn24.Name = "DataGridViewCheckBoxColumn24"
+        '
+        'DataGridViewCheckBoxColumn25
+        '
+        Me.DataGridViewCheckBoxColumn25.DataPropertyName = "c_type8"
+        Me.DataGridViewCheckBoxColumn25.HeaderText = "c_type8"
+        Me.DataGridViewCheckBoxColumn25.Name = "DataGridViewCheckBoxColumn25"
+        '
+        'DataGridViewCheckBoxColumn26
+        '
+        Me.DataGridViewCheckBoxColumn26.DataPropertyName = "c_type9"
+        Me.DataGridViewCheckBoxColumn26.HeaderText = "c_type9"
+        Me.DataGridViewCheckBoxColumn26.Name = "DataGridViewCheckBoxColumn26"
+        '
+        'DataGridViewCheckBoxColumn27
+        '
+        Me.DataGridViewCheckBoxColumn27.DataPropertyName = "c_type10"
+        Me.DataGridViewCheckBoxColumn27.HeaderText = "c_type10"
+        Me.DataGridViewCheckBoxColumn27.Name = "DataGridViewCheckBoxColumn27"
+        '
+        'DataGridViewTextBoxColumn133
+        '
+        Me.DataGridViewTextBoxColumn133.DataPropertyName = "c_lstsync"
+        Me.DataGridViewTextBoxColumn133.HeaderText = "c_lstsync"
+        Me.DataGridViewTextBoxColumn133.Name = "DataGridViewTextBoxColumn133"
+        '
+        'ImportCustView
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(884, 611)
+        Me.Controls.Add(Me.ShipToDataGridView)
+        Me.Controls.Add(Me.BillingDataGridView)
+        Me.Controls.Add(Me.m_VersionNo)
+        Me.Controls.Add(Me.m_SourceHeader)
+        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.BillingBindingNavigator)
+        Me.Controls.Add(Me.m_CmdSourceLoad)
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.MaximizeBox = False
+        Me.MaximumSize = New System.Drawing.Size(900, 650)
+        Me.MinimumSize = New System.Drawing.Size(900, 650)
+        Me.Name = "ImportCustView"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Live Customer Data"
+        CType(Me.BillingBindingNavigator, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.BillingBindingNavigator.ResumeLayout(False)
+        Me.BillingBindingNavigator.PerformLayout()
+        CType(Me.BillingBindingSourceLive, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.EvmeRelCustomerDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.CustImportBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TaldarenInventoryDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.InventoryBindingSourceLive, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ShipToBindingSourceLive, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.BillingDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ShipToDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+End Class

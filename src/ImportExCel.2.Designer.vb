@@ -1,0 +1,57 @@
+Partial Class ImportExCel
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents m_CmdSourceLoad As Button
+    Friend WithEvents BillingBindingNavigator As BindingNavigator
+    Friend WithEvents BindingNavigatorCountItem As ToolStripLabel
+    Friend WithEvents BindingNavigatorMoveFirstItem As ToolStripButton
+    Friend WithEvents BindingNavigatorMovePreviousItem As ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator As ToolStripSeparator
+    Friend WithEvents BindingNavigatorPositionItem As ToolStripTextBox
+    Friend WithEvents BindingNavigatorSeparator1 As ToolStripSeparator
+    Friend WithEvents BindingNavigatorMoveNextItem As ToolStripButton
+    Friend WithEvents BindingNavigatorMoveLastItem As ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator2 As ToolStripSeparator
+    Friend WithEvents CmdSaveAll As ToolStripButton
+    Friend WithEvents Label1 As Label
+    Friend WithEvents Label2 As Label
+    Friend WithEvents Label4 As Label
+    Friend WithEvents LoadDataThreadAD1 As LoadDataThreadAD
+    Friend WithEvents m_CmdUpdateInvt As Button
+    Friend WithEvents m_SourceHeader As Label
+    Friend WithEvents Label8 As Label
+    Friend WithEvents TaldarenInventoryDataSet As TaldarenInventoryDataSet
+    Friend WithEvents InventoryBindingSource As BindingSource
+    Friend WithEvents InventoryTableAdapter As TaldarenInventoryDataSetTableAdapters.InventoryTableAdapter
+    Friend WithEvents TableAdapterManagerTaldaren As TaldarenInventoryDataSetTableAdapters.TableAdapterManager
+    Friend WithEvents EvmeRelInventoryDataSet As EvmeRelInventoryDataSet
+    Friend WithEvents InventoryBindingSourceLive As BindingSource
+    Friend WithEvents InventoryTableAdapterLive As EvmeRelInventoryDataSetTableAdapters.InventoryTableAdapter
+    Friend WithEvents TableAdapterManagerLive As EvmeRelInventoryDataSetTableAdapters.TableAdapterManager
+    Friend WithEvents m_CmdImport As Button
+    Friend WithEvents Label5 As Label
+    Friend WithEvents m_CmdSourceRemove As Button
+    Friend WithEvents m_VersionNo As Label
+    Friend WithEvents InvtImportBindingSource As BindingSource
+    Friend WithEvents InvtImportTableAdapter As TaldarenInventoryDataSetTableAdapters.InvtImportTableAdapter
+    Friend WithEvents InvtImportDataGridView As DataGridView
+    Friend WithEvents Panel1 As Panel
+    Friend WithEvents m_RadioUpdated As RadioButton
+    Friend WithEvents m_RadioImported As RadioButton
+    Friend WithEvents Label3 As Label
+    Friend WithEvents m_RadioNotUpdated As RadioButton
+    Friend WithEvents m_RadioAllSource As RadioButton
+    Friend WithEvents Panel2 As Panel
+    Friend WithEvents Label6 As Label
+    Friend WithEvents m_CheckBoxAlt1 As CheckBox
+    Friend WithEvents m_CheckBoxSplitBox As CheckBox
+    Friend WithEvents m_CheckBoxUnit As CheckBox
+    Friend WithEvents m_CheckBoxJoin As CheckBox
+    Friend WithEvents m_CheckBoxLength As CheckBox
+    Friend WithEvents m_CheckBoxChop As CheckBox
+    Friend WithEvents m_CheckBoxCost As CheckBox
+    Friend WithEvents m_CheckBoxAlt4 As CheckBox
+    Friend WithEvents m_CheckBoxAlt3 As CheckBox
+    Friend WithEvents m_CheckBoxAlt2 As CheckBox
+    Friend WithEvents m_CheckBoxDescrip As CheckBox
+End Class
