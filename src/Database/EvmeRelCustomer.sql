@@ -1,0 +1,1 @@
+-- Schema of the EvmeRelCustomer database (SQL Server DDL): its tables come with the typed DataSet that uses them.

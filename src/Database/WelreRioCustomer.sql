@@ -1,0 +1,1 @@
+-- Schema of the WelreRioCustomer database (SQL Server DDL): its tables come with the typed DataSet that uses them.
