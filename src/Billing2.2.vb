@@ -36,12 +36,12 @@ Partial Public Class Billing2
     ''' Sets the same table selection string as m_CmdBilling_Click. The two handlers differ only in
     ''' the mode letter they pass to TrdLoadTables.
     ''' </summary>
-    Private Sub m_CmdSourceLoad_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub m_CmdSourceLoad_Click(ByVal sender As Object, ByVal e As EventArgs) Handles m_CmdSourceLoad.Click
         m_DataTablesUpd = "123456789012TL"
         Call TrdLoadTables("S")
         Exit Sub
     End Sub
-    Private Sub m_CmdBilling_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub m_CmdBilling_Click(ByVal sender As Object, ByVal e As EventArgs) Handles m_CmdTargetLoad.Click
         m_DataTablesUpd = "123456789012TL"
         Call TrdLoadTables("T")
         Exit Sub
@@ -51,7 +51,7 @@ Partial Public Class Billing2
     ''' Saves every pending change in WelreRioCustomerDataSet, including the rows that
     ''' m_CmdMerge_Click added, but only after the user confirms.
     ''' </summary>
-    Private Sub CmdSaveAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CmdSaveAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdSaveAll.Click
         ' p_GetYesNo reads its prompt from v_Msg and its icon from v_MsgIcon, and puts the answer
         ' in v_ans, so both values must be set before the call.
         v_Msg = v_SaveMessage
@@ -184,13 +184,13 @@ Partial Public Class Billing2
                 vl_WorkTwo = Trim(CStr(sourceROW("Zip")))
             End If
             ' A ZIP longer than 10 characters becomes "ZNULL". A value of exactly 10 characters is
-            ' kept only if its seventh character is a hyphen. Shorter values pass unchanged.
+            ' kept only if its sixth character is a hyphen. Shorter values pass unchanged.
             vl_TxtLen = Len(vl_WorkTwo)
             If vl_TxtLen > 10 Then
                 vl_WorkTwo = "ZNULL"
             End If
             If vl_TxtLen = 10 Then
-                If Mid(vl_WorkTwo, 7, 1) <> "-" Then
+                If Mid(vl_WorkTwo, 6, 1) <> "-" Then
                     vl_WorkTwo = "ZNULL"
                 End If
             End If

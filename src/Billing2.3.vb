@@ -124,7 +124,7 @@ Partial Public Class Billing2
     Private Sub m_CmdEmpty_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles m_CmdEmpty.Click
         p_ProGressBar(True, "Deleting Target Datatable...", 2)
         Dim vl_BillingSourceDt As DataTable = WelreRioCustomerDataSet.Billing
-        For Each vl_ThisRow As DataRow In vl_BillingSourceDt.Rows
+        For Each vl_ThisRow As DataRow In vl_BillingSourceDt.Select()
             vl_ThisRow.Delete()
         Next
         p_ProGressBar(False, "Deleting Target Datatable...", 0)
