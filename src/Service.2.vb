@@ -28,6 +28,22 @@ Partial Public Class Service
     Private Delegate Sub m_CompleteHandler(ByRef t_CloneName1 As DataSet, ByRef t_CloneName2 As DataSet, ByRef t_CloneName3 As DataSet, ByRef t_CloneName4 As DataSet)         'Complete
     Private Delegate Sub m_ProgressBarHandler(ByVal t_Title As String)        'ProgressBar
 
+    Private Sub m_CmdSourceLoad_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles m_CmdSourceLoad.Click
+
+        m_DataTablesUpd = "123456789012TL"
+
+        TrdLoadTables("S")
+
+    End Sub
+
+    Private Sub m_CmdBilling_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles m_CmdTargetLoad.Click
+
+        m_DataTablesUpd = "123456789012TL"
+
+        TrdLoadTables("T")
+
+    End Sub
+
     ''' <summary>
     ''' Saves every pending insert, edit and delete in the live dataset, but only after the user
     ''' answers Yes.

@@ -1,8 +1,24 @@
 Imports System.Windows.Forms
 Imports System.Drawing
 
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Service
     Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
 
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
@@ -1865,5 +1881,123 @@ Partial Class Service
         Me.PerformLayout()
 
     End Sub
-
+    Friend WithEvents ShipToTableAdapterLive As WelreRioCustomerDataSetTableAdapters.ShipToTableAdapter
+    Friend WithEvents DataGridViewCheckBoxColumn31 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn32 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn33 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn34 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn35 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn36 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn37 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn38 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn39 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn40 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn41 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn68 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn69 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn70 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn71 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn72 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn73 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn74 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn75 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn76 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn77 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn78 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn79 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn80 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn81 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn82 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn83 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn84 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn85 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn86 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn87 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn88 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn89 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn90 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn91 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn92 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn93 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn94 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn95 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn96 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn97 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn98 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn15 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn99 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn100 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn101 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn102 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn103 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn104 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn105 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn106 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn107 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn108 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn109 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn110 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn111 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn112 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn113 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn114 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn115 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn116 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn117 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn118 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn119 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn120 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn121 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn122 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn123 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn124 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn125 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn126 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn16 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn127 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn17 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn128 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn129 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn130 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn131 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn18 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn19 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn20 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn21 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn22 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn23 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn24 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn25 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn26 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn27 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn132 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn133 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn134 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn28 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn42 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn135 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn136 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn137 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn138 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn139 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn140 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn43 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn44 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn45 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn46 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn47 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn48 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn49 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn50 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn51 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn52 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn53 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn54 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn141 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn142 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn143 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn144 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn145 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn146 As DataGridViewTextBoxColumn
+    Friend WithEvents m_CmdEmpty As Button
 End Class

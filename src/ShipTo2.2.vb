@@ -1,7 +1,7 @@
 Partial Public Class ShipTo2
     Inherits System.Windows.Forms.Form
 
-    Private Sub Billing_Load(sender As Object, e As EventArgs)
+    Private Sub Billing_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         CustomerDataSetClone = WelreRioCustomerDataSet.Clone
         CustomerDataSetClone.Clear()
         ' The run count shown to the user starts at zero.

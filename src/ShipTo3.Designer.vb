@@ -828,7 +828,7 @@ Partial Class ShipTo3
         Me.TableAdapterManagerLive.CreditCardTableAdapter = Nothing
         Me.TableAdapterManagerLive.DiscountTableAdapter = Nothing
         Me.TableAdapterManagerLive.HistoryTableAdapter = Nothing
-        Me.TableAdapterManagerLive.ShipToTableAdapter = Nothing
+        Me.TableAdapterManagerLive.ShipToTableAdapter = Me.ShipToTableAdapter
         Me.TableAdapterManagerLive.SysDiscTableAdapter = Nothing
         Me.TableAdapterManagerLive.UpdateOrder = AppendTools.WelreRioCustomerDataSetTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
         '

@@ -107,8 +107,9 @@ Public Class ShipTo3
 
                 Main.p_ProGressBar(True, "Updating Customer Data...", 2)
                 ' UpdateAll goes through the adapters registered on TableAdapterManagerLive; the
-                ' designer assigns BillingTableAdapterLive to it and sets the other adapters to
-                ' Nothing. Inserts run first, then updates, then deletes, per its UpdateOrder.
+                ' designer assigns BillingTableAdapterLive and ShipToTableAdapter to it and sets the
+                ' other adapters to Nothing. Inserts run first, then updates, then deletes, per its
+                ' UpdateOrder.
                 Me.TableAdapterManagerLive.UpdateAll(Me.WelreRioCustomerDataSet)
                 Main.p_ProGressBar(False, "Updating Customer Data...", 0)
 
@@ -116,7 +117,7 @@ Public Class ShipTo3
 
                 ' Only the exception text is shown; the progress window is hidden below whether or
                 ' not the update failed.
-                MsgBox(t_Except.Message, MsgBoxStyle.OkOnly, MsgBoxStyle.Critical)
+                MsgBox(t_Except.Message, MsgBoxStyle.OkOnly Or MsgBoxStyle.Critical)
 
             End Try
             DeclareSystemVar.v_WorkProGressBar.Hide()
@@ -423,7 +424,7 @@ Public Class ShipTo3
 
             Catch t_Except As Exception
 
-                MsgBox(t_Except.Message, MsgBoxStyle.OkOnly, MsgBoxStyle.Critical)
+                MsgBox(t_Except.Message, MsgBoxStyle.OkOnly Or MsgBoxStyle.Critical)
 
             End Try
             DeclareSystemVar.v_WorkProGressBar.Hide()
