@@ -22,7 +22,7 @@ Partial Public Class ImportCust
 
             Catch ex As Exception
                 Err = ex
-                MsgBox(Err.Message, MsgBoxStyle.OkOnly, MsgBoxStyle.Critical)
+                MsgBox(Err.Message, MsgBoxStyle.OkOnly Or MsgBoxStyle.Critical)
             End Try
             ' Hidden outside the Try so the progress display also closes when UpdateAll throws.
             v_WorkProGressBar.Hide()
@@ -505,7 +505,7 @@ Partial Public Class ImportCust
 
         Catch ex As Exception
             Err = ex
-            MsgBox(Err.Message, MsgBoxStyle.OkOnly, MsgBoxStyle.Critical)
+            MsgBox(Err.Message, MsgBoxStyle.OkOnly Or MsgBoxStyle.Critical)
         End Try
         v_WorkProGressBar.Hide()
         ' Both buttons are turned off once the run completes, so neither the import nor Save All

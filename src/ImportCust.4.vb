@@ -265,7 +265,6 @@ Partial Public Class ImportCust
     ''' </summary>
     Private Sub m_CmdSourceRemove_Click(sender As Object, e As EventArgs) Handles m_CmdSourceRemove.Click
         v_Msg = "This will Remove (Reset All Source Import Data) as Done, Reuseable for Next New Import... Are you ready to Reset the Current Import Data?"
-        v_Msg = v_SaveMessage
         v_MsgIcon = MsgBoxStyle.AbortRetryIgnore
         Call p_GetYesNo()
         If v_ans = "No" Then Exit Sub
@@ -284,7 +283,7 @@ Partial Public Class ImportCust
         Catch ex As Exception
             ' Errors are shown in a message box; the progress bar is hidden after the Try either
             ' way.
-            MsgBox(ex.Message, , MsgBoxStyle.Critical)
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
         v_WorkProGressBar.Hide()
 
@@ -298,7 +297,6 @@ Partial Public Class ImportCust
     ''' </summary>
     Private Sub m_CmdSourceDelete_Click(sender As Object, e As EventArgs) Handles m_CmdSourceDelete.Click
         v_Msg = "This will Delete All Items marked as Removed... Are you ready to Delete Removed Items From Import Data?"
-        v_Msg = v_SaveMessage
         v_MsgIcon = MsgBoxStyle.AbortRetryIgnore
         Call p_GetYesNo()
         If v_ans = "No" Then Exit Sub
@@ -316,7 +314,7 @@ Partial Public Class ImportCust
             TableAdapterManagerTaldaren.UpdateAll(TaldarenInventoryDataSet)
             Call p_ProGressBar(False, "Updating Source Import Data Table...", 0)
         Catch ex As Exception
-            MsgBox(ex.Message, , MsgBoxStyle.Critical)
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
         ' Runs after both success and a caught error, before the master files are reloaded.
         v_WorkProGressBar.Hide()

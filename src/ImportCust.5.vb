@@ -133,6 +133,7 @@ Partial Public Class ImportCust
                                 ' remove and insert options work on the upper-case text.
                                 cPrevExcelNumber = UCase(Trim(cell.value))
                                 cExcelNumber = f_ReturnWithOutReturnKey(cPrevExcelNumber)
+                                cPrevExcelNumber = cExcelNumber
 
                                 If Not m_RadioItemNoChange.Checked Then
                                     ' With Insert selected, a non-blank remove box first cuts off

@@ -34,7 +34,7 @@ Partial Public Class ImportCustView
     Private Delegate Sub m_ProgressBarHandler(ByVal t_Title As String)
     Private Delegate Sub m_CancelHandler()
 
-    Private Sub Billing_Load(sender As Object, e As EventArgs)
+    Private Sub Billing_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim cFilePath As String
         Dim lLength As Int16
 

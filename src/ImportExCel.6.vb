@@ -21,7 +21,6 @@ Partial Public Class ImportExCel
     ''' </summary>
     Private Sub m_CmdSourceRemove_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles m_CmdSourceRemove.Click
         v_Msg = "This will Remove (Reset All Source Import Data) as Done, Reuseable for Next New Import... Are you ready to Reset the Current Import Data?"
-        v_Msg = v_SaveMessage
         ' The prompt is then asked through p_GetYesNo, and only an answer of No cancels.
         v_MsgIcon = 2
         Call p_GetYesNo()
@@ -54,7 +53,6 @@ Partial Public Class ImportExCel
     ''' </summary>
     Private Sub m_CmdSourceDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles m_CmdSourceDelete.Click
         v_Msg = "This will Delete All Items marked as Removed... Are you ready to Delete Removed Items From Import Data?"
-        v_Msg = v_SaveMessage
         v_MsgIcon = 2
         Call p_GetYesNo()
         If v_ans = "No" Then

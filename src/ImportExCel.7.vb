@@ -83,7 +83,7 @@ Partial Public Class ImportExCel
     ''' Every field checkbox re-evaluates the update button. The Add and multiple warehouse boxes
     ''' are not in this list.
     ''' </summary>
-    Private Sub m_AnyCheckBox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles m_CheckBoxWidth.Click, m_CheckBoxLength.Click, m_CheckBoxHeight.Click, m_CheckBoxCost.Click, m_CheckBoxAlt4.Click, m_CheckBoxAlt3.Click, m_CheckBoxAlt2.Click, m_CheckBoxAlt1.Click, m_CheckBoxUnit.Click, m_CheckBoxSplitBox.Click, m_CheckBoxChop.Click, m_CheckBoxRabbet.Click, m_CheckBoxJoin.Click, m_CheckBoxDescrip.Click
+    Private Sub m_AnyCheckBox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles m_CheckBoxWidth.Click, m_CheckBoxLength.Click, m_CheckBoxHeight.Click, m_CheckBoxCost.Click, m_CheckBoxAlt4.Click, m_CheckBoxAlt3.Click, m_CheckBoxAlt2.Click, m_CheckBoxAlt1.Click, m_CheckBoxUnit.Click, m_CheckBoxSplitBox.Click, m_CheckBoxChop.Click, m_CheckBoxRabbet.Click, m_CheckBoxJoin.Click, m_CheckBoxDescrip.Click, m_CheckBoxOnHand.Click
         m_ApplyUpdate()
     End Sub
 
@@ -115,6 +115,7 @@ Partial Public Class ImportExCel
             If m_CheckBoxSplitBox.CheckState = CheckState.Checked Then vp_StopProcess = False
             If m_CheckBoxUnit.CheckState = CheckState.Checked Then vp_StopProcess = False
             If m_CheckBoxWidth.CheckState = CheckState.Checked Then vp_StopProcess = False
+            If m_CheckBoxOnHand.CheckState = CheckState.Checked Then vp_StopProcess = False
         End If
 
         If vp_StopProcess = True Then

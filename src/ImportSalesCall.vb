@@ -128,7 +128,7 @@ Public Class ImportSalesCall
                 Me.TableAdapterManagerTaldaren.UpdateAll(Me.TaldarenInventoryDataSet)
                 Call Main.p_ProGressBar(False, "Updating Source Import Data Table...", 0)
             Catch Exp As Exception
-                MsgBox(Exp.Message, MsgBoxStyle.OkOnly, MsgBoxStyle.Critical)
+                MsgBox(Exp.Message, MsgBoxStyle.OkOnly Or MsgBoxStyle.Critical)
             End Try
             ' Runs whether or not the update failed, because the error is only shown in a message
             ' box.
@@ -138,9 +138,6 @@ Public Class ImportSalesCall
 
     Private Sub m_CmdSourceDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles m_CmdSourceDelete.Click
         DeclareSystemVar.v_Msg = "This will Delete All Items marked as Removed... Are you ready to Delete Removed Items From Import Data?"
-        ' This assignment replaces the text set on the line above, so the prompt shown is the
-        ' shared save message.
-        DeclareSystemVar.v_Msg = DeclareSystemVar.v_SaveMessage
         DeclareSystemVar.v_MsgIcon = 2
         Call Main.p_GetYesNo()
         ' Unlike the save command, any answer other than "No" goes ahead.
@@ -160,7 +157,7 @@ Public Class ImportSalesCall
                 Me.TableAdapterManagerTaldaren.UpdateAll(Me.TaldarenInventoryDataSet)
                 Call Main.p_ProGressBar(False, "Updating Source Import Data Table...", 0)
             Catch Exp As Exception
-                MsgBox(Exp.Message, MsgBoxStyle.OkOnly, MsgBoxStyle.Critical)
+                MsgBox(Exp.Message, MsgBoxStyle.OkOnly Or MsgBoxStyle.Critical)
             End Try
             DeclareSystemVar.v_WorkProGressBar.Hide()
         End If
@@ -432,7 +429,7 @@ Public Class ImportSalesCall
                 Next
                 Call Main.p_ProGressBar(False, "Importing Spreadsheet Data...", 0)
             Catch Exp As Exception
-                MsgBox(Exp.Message, MsgBoxStyle.OkOnly, MsgBoxStyle.Critical)
+                MsgBox(Exp.Message, MsgBoxStyle.OkOnly Or MsgBoxStyle.Critical)
             End Try
             ' Runs after the Try block even when an error was caught, so Excel is closed and its
             ' COM references are released. The book and the application are closed before they are
