@@ -30,7 +30,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1,1433;Initial Catalog=TaldarenInventory;User ID=appendtools;Password=appendtools")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1,1433;Initial Catalog=TaldarenInventory;User ID=appendtools;Password=appendtools;Persist Security Info=True")>  _
         Public ReadOnly Property TaldarenInventoryConnectionString() As String
             Get
                 Return CType(Me("TaldarenInventoryConnectionString"),String)
@@ -40,7 +40,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1,1433;Initial Catalog=EvmeRelInventory;User ID=appendtools;Password=appendtools")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1,1433;Initial Catalog=EvmeRelInventory;User ID=appendtools;Password=appendtools;Persist Security Info=True")>  _
         Public ReadOnly Property EvmeRelInventoryConnectionString() As String
             Get
                 Return CType(Me("EvmeRelInventoryConnectionString"),String)
@@ -50,7 +50,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1,1433;Initial Catalog=EvmeRelCustomer;User ID=appendtools;Password=appendtools")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1,1433;Initial Catalog=EvmeRelCustomer;User ID=appendtools;Password=appendtools;Persist Security Info=True")>  _
         Public ReadOnly Property EvmeRelCustomerConnectionString() As String
             Get
                 Return CType(Me("EvmeRelCustomerConnectionString"),String)
@@ -60,7 +60,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1,1433;Initial Catalog=Customer;User ID=appendtools;Password=appendtools")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1,1433;Initial Catalog=Customer;User ID=appendtools;Password=appendtools;Persist Security Info=True")>  _
         Public ReadOnly Property CustomerConnectionString() As String
             Get
                 Return CType(Me("CustomerConnectionString"),String)
@@ -70,7 +70,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1,1433;Initial Catalog=WelreRioCustomer;User ID=appendtools;Password=appendtools")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1,1433;Initial Catalog=WelreRioCustomer;User ID=appendtools;Password=appendtools;Persist Security Info=True")>  _
         Public ReadOnly Property WelreRioCustomerConnectionString() As String
             Get
                 Return CType(Me("WelreRioCustomerConnectionString"),String)
@@ -80,7 +80,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1,1433;Initial Catalog=WelreRioSystem;User ID=appendtools;Password=appendtools")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1,1433;Initial Catalog=WelreRioSystem;User ID=appendtools;Password=appendtools;Persist Security Info=True")>  _
         Public ReadOnly Property WelreRioSystemConnectionString() As String
             Get
                 Return CType(Me("WelreRioSystemConnectionString"),String)
@@ -90,7 +90,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1,1433;Initial Catalog=TeldeTorData;User ID=appendtools;Password=appendtools")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1,1433;Initial Catalog=TeldeTorData;User ID=appendtools;Password=appendtools;Persist Security Info=True")>  _
         Public ReadOnly Property TeldeTorDataConnectionString() As String
             Get
                 Return CType(Me("TeldeTorDataConnectionString"),String)

@@ -45,7 +45,7 @@ Friend NotInheritable Class SqlServerStandIn
     End Sub
 
     Public Shared Function ConnectionString(catalog As String) As String
-        Return $"Data Source=127.0.0.1,{Port};Initial Catalog={catalog};User ID=appendtools;Password=appendtools"
+        Return $"Data Source=127.0.0.1,{Port};Initial Catalog={catalog};User ID=appendtools;Password=appendtools;Persist Security Info=True"
     End Function
 
     ''' <summary>Runs a statement with its values as parameters @p0, @p1, ... and returns the rows it changed.</summary>
