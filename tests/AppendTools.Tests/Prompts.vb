@@ -18,7 +18,8 @@ Friend Module Prompts
         For Each a In answers
             Pending.Enqueue(a)
         Next
-        If Clicker Is Nothing Then Clicker = New System.Windows.Forms.Timer With {.Interval = 20}
+        If Clicker IsNot Nothing Then Clicker.Dispose()
+        Clicker = New System.Windows.Forms.Timer With {.Interval = 20}
         Clicker.Start()
     End Sub
 
