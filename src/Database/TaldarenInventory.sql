@@ -342,7 +342,7 @@ CREATE TABLE [dbo].[CustImport] (
     [c_mobilephone] NCHAR(20) NULL,
     [c_website] NCHAR(75) NULL,
     [c_email] NCHAR(75) NULL,
-    [c_taxid] NCHAR(20) NULL,
+    [c_taxid] NCHAR(1) NULL,
     [c_terms] NCHAR(30) NULL,
     [c_misc1] NCHAR(50) NULL,
     [c_misc2] NCHAR(50) NULL,
