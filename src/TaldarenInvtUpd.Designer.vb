@@ -173,6 +173,8 @@ Partial Class TaldarenInvtUpd
         '
         'InventoryDataGridView
         '
+        Me.InventoryDataGridView.AllowUserToAddRows = False
+        Me.InventoryDataGridView.AllowUserToDeleteRows = False
         Me.InventoryDataGridView.DataSource = Me.InventoryBindingSource
         Me.InventoryDataGridView.Location = New System.Drawing.Point(12, 34)
         Me.InventoryDataGridView.Name = "InventoryDataGridView"
