@@ -33,6 +33,12 @@ Public Class ProGressBar
         v_CancelLoadDataSet = True
     End Sub
 
+    ' Under Mono a modal screen disables every window already created, hidden ones too, so the
+    ' window is enabled again each time it is shown, for Cancel to be clicked.
+    Private Sub ProGressBar_VisibleChanged(sender As Object, e As EventArgs) Handles Me.VisibleChanged
+        If Me.Visible Then Me.Enabled = True
+    End Sub
+
     Private Sub ProGressBar_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         If e.CloseReason = CloseReason.UserClosing Then
             e.Cancel = True
