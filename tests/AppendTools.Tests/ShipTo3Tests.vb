@@ -1,0 +1,84 @@
+''' <summary>
+''' The View Zip/Inv screen: customers with a live Billing row become base service rows, missing
+''' zip codes of live Billing are built and saved, and a customer's invoices and charges are shown.
+''' </summary>
+<Collection("SqlServerStandIn")>
+Public Class ShipTo3Tests
+
+    <Fact>
+    Public Sub MergesCustomersIntoServiceRowsAndBuildsTheirMissingZipcodesAndSavesBoth()
+        SqlServerStandIn.Fresh()
+        ShipTo2Tests.AddCustomer(6, "Kona", Date.Today)
+        ShipTo2Tests.AddCustomer(7, "Hilo,", #3/4/2021#)
+        ShipTo2Tests.AddBilling("000007", "96799-1234", "Kailua")
+        SqlServerStandIn.Execute("WelreRioSystem", "INSERT INTO Zipcode (c_zipcode, c_city, c_state) VALUES ('96720', 'Hilo', 'HI')")
+        SqlServerStandIn.Execute("WelreRioCustomer", "INSERT INTO ShipTo (c_shipno, c_custno) VALUES ('000050', '000050')")
+        Screens.Drive(Of ShipTo3)(
+            Sub(screen)
+                Screens.ClickAndWait(screen.m_CmdSourceLoad)
+                Assert.Equal(2, screen.TeldeTorDataDataSet.Customers.Rows.Count)
+                Screens.ClickAndWait(screen.m_CmdTargetLoad)
+                Assert.Equal(1, screen.WelreRioCustomerDataSet.ShipTo.Rows.Count)
+                Screens.ClickAndWait(screen.m_CmdMerge)
+                Assert.Equal("2", screen.m_NotAdded.Text)
+                Prompts.AnswerNext(DialogResult.Yes)
+                Screens.ClickAndWait(screen.CmdSaveAll)
+                Screens.ClickAndWait(screen.m_CmdMergeSource)
+                Prompts.AnswerNext(DialogResult.Yes)
+                Screens.ClickAndWait(screen.m_CmdSaveSource)
+                Assert.Empty(Prompts.Shown.Skip(1))
+                Screens.ClickAndWait(screen.m_CmdEmpty)
+                Assert.Equal("0", screen.m_TotalSourceCnt.Text)
+            End Sub)
+        Assert.Equal({"000050|000050||||||", "000007|000007|001,No Service Setup|Hilo|96720|ZNULL|1|2021-03-04"},
+                     ShipTo2Tests.ShipTo("SELECT c_shipno, c_custno, c_srvcode, c_city, c_zip, c_framer, c_daycnt, substr(c_lcdate, 1, 10) FROM ShipTo ORDER BY c_custno DESC"))
+        Assert.Equal({"96720|Hilo|HI||", "96799|Kailua|HI|ZNULL|True"},
+                     SqlServerStandIn.Table("WelreRioSystem", "SELECT c_zipcode, c_city, c_state, c_county, c_active FROM Zipcode ORDER BY c_zipcode").Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray.Select(Function(v) Trim(v.ToString())))).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub ASaveTheDatabaseRefusesShowsItsErrorUnderTheUsualTitleAndLeavesTheLiveRows()
+        SqlServerStandIn.Fresh()
+        ShipTo2Tests.AddCustomer(7, "Hilo", Date.Today)
+        ShipTo2Tests.AddBilling("000007", "96720", "Hilo")
+        ' The customer's service row is there from an earlier run, but live ShipTo is not loaded.
+        SqlServerStandIn.Execute("WelreRioCustomer", "INSERT INTO ShipTo (c_shipno, c_custno, c_company) VALUES ('000007', '000007', 'Earlier')")
+        Screens.Drive(Of ShipTo3)(
+            Sub(screen)
+                Screens.ClickAndWait(screen.m_CmdSourceLoad)
+                Screens.ClickAndWait(screen.m_CmdMerge)
+                Prompts.AnswerNext(DialogResult.Yes)
+                Screens.ClickAndWait(screen.CmdSaveAll)
+                Assert.Contains("c_shipno", Prompts.Shown(1))
+                Assert.Equal(Prompts.Captions(0), Prompts.Captions(1))
+            End Sub)
+        Assert.Equal({"000007|Earlier"}, ShipTo2Tests.ShipTo("SELECT c_shipno, c_company FROM ShipTo"))
+    End Sub
+
+    <Fact>
+    Public Sub DoubleClickOnACustomersRowHeaderShowsItsInvoicesAndTheChargesOfTheFirst()
+        SqlServerStandIn.Fresh()
+        ShipTo2Tests.AddCustomer(7, "Hilo", Date.Today)
+        ShipTo2Tests.AddCustomer(8, "Hilo", Date.Today)
+        For Each invoice In {("A100", 7), ("B200", 8), ("B201", 8)}
+            SqlServerStandIn.Execute("TeldeTorData", "INSERT INTO InvoicesTbl (Invoice, CustomerID) VALUES (@p0, @p1)", invoice.Item1, invoice.Item2)
+            SqlServerStandIn.Execute("TeldeTorData", "INSERT INTO InvChrgsTbl (Invoice, Price) VALUES (@p0, 1)", invoice.Item1)
+        Next
+        Screens.Drive(Of ShipTo3)(
+            Sub(screen)
+                Assert.Equal(3, screen.TeldeTorDataDataSet.InvChrgsTbl.Rows.Count)
+                Dim grid = screen.BillingDataGridView
+                ' Under Mono a grid open to new rows adds a pending new row to a list refilled from
+                ' empty: the grid then hides the merged rows and that row becomes the current invoice.
+                grid.AllowUserToAddRows = False
+                screen.InvoicesTblDataGridView.AllowUserToAddRows = False
+                Screens.ClickAndWait(screen.m_CmdSourceLoad)
+                grid.CurrentCell = grid(0, 1)
+                GetType(DataGridView).GetMethod("OnRowHeaderMouseDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid,
+                    {New DataGridViewCellMouseEventArgs(-1, 1, 5, 5, New MouseEventArgs(MouseButtons.Left, 2, 5, 5, 0))})
+                Assert.Equal({"B200", "B201"}, screen.TeldeTorDataDataSet.InvoicesTbl.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Invoice"))).OrderBy(Function(s) s).ToArray())
+                Assert.Equal({"B200"}, screen.TeldeTorDataDataSet.InvChrgsTbl.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Invoice"))).ToArray())
+            End Sub)
+    End Sub
+
+End Class
