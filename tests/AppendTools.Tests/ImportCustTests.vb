@@ -7,7 +7,7 @@ Public Class ImportCustTests
     Implements IDisposable
 
     Private Const Staging = "TaldarenInventory", Live = "EvmeRelCustomer"
-    Private ReadOnly Workbook As String = IO.Path.Combine(IO.Path.GetDirectoryName(New Uri(GetType(ImportCust).Assembly.CodeBase).LocalPath), "ExcelFiles", "ImportCust.xlsx")
+    Private ReadOnly Workbook As String = TestWorkbook.InExcelFiles("ImportCust.xlsx")
 
     Public Sub New()
         SqlServerStandIn.Fresh()
@@ -15,11 +15,6 @@ Public Class ImportCustTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         IO.File.Delete(Workbook)
-    End Sub
-
-    ' Raises a control's event the way a user's click does, through its protected On... method.
-    Friend Shared Sub Raise(control As Control, method As String, e As EventArgs)
-        control.GetType().GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {e})
     End Sub
 
     Private Shared Sub Stage(custno As String, taxid As String, updcode As String, Optional phone As String = "(937) 555-1234")
@@ -107,7 +102,7 @@ Public Class ImportCustTests
         Screens.Drive(Of ImportCust)(
             Sub(screen)
                 Screens.ClickAndWait(screen.m_CmdSourceLoad)
-                Raise(screen.m_CheckBoxDescrip, "OnClick", EventArgs.Empty)
+                Screens.Raise(screen.m_CheckBoxDescrip, "OnClick", EventArgs.Empty)
                 Assert.True(screen.m_CmdUpdateInvt.Enabled)
                 Prompts.AnswerNext(DialogResult.Yes)
                 Screens.ClickAndWait(screen.m_CmdUpdateInvt)
@@ -170,7 +165,7 @@ Public Class ImportCustTests
                             End Sub
                         For Each v_MemUsagePrecentLimit In {0, 100}
                             viewer.Start()
-                            Raise(screen.m_LinkRebuildKeyID, "OnClick", EventArgs.Empty)
+                            Screens.Raise(screen.m_LinkRebuildKeyID, "OnClick", EventArgs.Empty)
                         Next
                     End Using
                 End Sub)

@@ -8,7 +8,7 @@ Public Class ImportExCelTests
     Implements IDisposable
 
     Private Const Staging = "TaldarenInventory", Live = "EvmeRelInventory"
-    Private ReadOnly Workbook As String = IO.Path.Combine(IO.Path.GetDirectoryName(New Uri(GetType(ImportExCel).Assembly.CodeBase).LocalPath), "ExcelFiles", "Import.xlsx")
+    Private ReadOnly Workbook As String = TestWorkbook.InExcelFiles("Import.xlsx")
 
     Public Sub New()
         SqlServerStandIn.Fresh()
@@ -38,7 +38,7 @@ Public Class ImportExCelTests
 
     Private Shared Sub Tick(box As CheckBox, ParamArray answers() As DialogResult)
         Prompts.AnswerNext(answers)
-        ImportCustTests.Raise(box, "OnClick", EventArgs.Empty)
+        Screens.Raise(box, "OnClick", EventArgs.Empty)
     End Sub
 
     <Fact>
@@ -165,7 +165,7 @@ Public Class ImportExCelTests
         Screens.Drive(Of ImportExCel)(
             Sub(screen)
                 Screens.ClickAndWait(screen.m_CmdSourceLoad)
-                ImportCustTests.Raise(screen.m_ReSetUpdLink, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(screen.m_ReSetUpdLink.Links(0)))
+                Screens.Raise(screen.m_ReSetUpdLink, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(screen.m_ReSetUpdLink.Links(0)))
                 Prompts.AnswerNext(DialogResult.Yes)
                 Screens.ClickAndWait(screen.CmdSaveAll)
             End Sub)
@@ -178,7 +178,7 @@ Public Class ImportExCelTests
         Screens.Drive(Of ImportExCel)(
             Sub(screen)
                 Screens.ClickAndWait(screen.m_CmdSourceLoad)
-                ImportCustTests.Raise(screen.m_LinkRebuildKeyID, "OnClick", EventArgs.Empty)
+                Screens.Raise(screen.m_LinkRebuildKeyID, "OnClick", EventArgs.Empty)
                 Prompts.AnswerNext(DialogResult.Yes)
                 Screens.ClickAndWait(screen.CmdSaveAll)
             End Sub)

@@ -7,7 +7,7 @@ Public Class ImportSalesCallTests
     Implements IDisposable
 
     Private Const Staging = "TaldarenInventory"
-    Private ReadOnly Workbook As String = IO.Path.Combine(IO.Path.GetDirectoryName(New Uri(GetType(ImportSalesCall).Assembly.CodeBase).LocalPath), "ExcelFiles", "SalesCallCaltanor.xlsx")
+    Private ReadOnly Workbook As String = TestWorkbook.InExcelFiles("SalesCallCaltanor.xlsx")
 
     Public Sub New()
         SqlServerStandIn.Fresh()

@@ -32,6 +32,11 @@ Friend Module Screens
         Loop
     End Sub
 
+    ' Raises a control's event the way a user's action does, through its protected On... method.
+    Public Sub Raise(control As Control, method As String, e As EventArgs)
+        control.GetType().GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {e})
+    End Sub
+
     ' Clicks and waits until the shared progress window is hidden again.
     Public Sub ClickAndWait(button As Object)
         button.PerformClick()

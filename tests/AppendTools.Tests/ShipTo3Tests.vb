@@ -74,8 +74,7 @@ Public Class ShipTo3Tests
                 screen.InvoicesTblDataGridView.AllowUserToAddRows = False
                 Screens.ClickAndWait(screen.m_CmdSourceLoad)
                 grid.CurrentCell = grid(0, 1)
-                GetType(DataGridView).GetMethod("OnRowHeaderMouseDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid,
-                    {New DataGridViewCellMouseEventArgs(-1, 1, 5, 5, New MouseEventArgs(MouseButtons.Left, 2, 5, 5, 0))})
+                Screens.Raise(grid, "OnRowHeaderMouseDoubleClick", New DataGridViewCellMouseEventArgs(-1, 1, 5, 5, New MouseEventArgs(MouseButtons.Left, 2, 5, 5, 0)))
                 Assert.Equal({"B200", "B201"}, screen.TeldeTorDataDataSet.InvoicesTbl.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Invoice"))).OrderBy(Function(s) s).ToArray())
                 Assert.Equal({"B200"}, screen.TeldeTorDataDataSet.InvChrgsTbl.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Invoice"))).ToArray())
             End Sub)
