@@ -354,6 +354,7 @@ Partial Class ShipTo3
         '
         'BillingDataGridView
         '
+        Me.BillingDataGridView.AllowUserToAddRows = False
         Me.BillingDataGridView.AutoGenerateColumns = False
         Me.BillingDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.BillingDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.CustomerIDDataGridViewTextBoxColumn, Me.TitleDataGridViewTextBoxColumn, Me.FirstNameDataGridViewTextBoxColumn, Me.LastNameDataGridViewTextBoxColumn, Me.CompanyDataGridViewTextBoxColumn, Me.AddressDataGridViewTextBoxColumn, Me.CityDataGridViewTextBoxColumn, Me.StateDataGridViewTextBoxColumn, Me.ZIPDataGridViewTextBoxColumn, Me.ContactDataGridViewTextBoxColumn, Me.HomePhoneDataGridViewTextBoxColumn, Me.WorkPhoneDataGridViewTextBoxColumn, Me.FaxDataGridViewTextBoxColumn, Me.EmailDataGridViewTextBoxColumn, Me.NotesDataGridViewTextBoxColumn, Me.LocStreetDataGridViewTextBoxColumn, Me.LocCityDataGridViewTextBoxColumn, Me.LocDirectionsDataGridViewTextBoxColumn, Me.LastServiceDataGridViewTextBoxColumn, Me.OrigCostDataGridViewTextBoxColumn, Me.FollowCostDataGridViewTextBoxColumn, Me.IslandDataGridViewCheckBoxColumn, Me.InActiveDataGridViewCheckBoxColumn, Me.NoWarrantyDataGridViewCheckBoxColumn, Me.CommercialDataGridViewCheckBoxColumn, Me.MonthChrgDataGridViewTextBoxColumn, Me.BatchDataGridViewTextBoxColumn, Me.AntMailDataGridViewCheckBoxColumn, Me.RodentBaitDataGridViewCheckBoxColumn, Me.RBCostDataGridViewTextBoxColumn, Me.ClusFliesDataGridViewCheckBoxColumn, Me.QuarterlyDataGridViewCheckBoxColumn, Me.AntFreqDataGridViewTextBoxColumn, Me.RodentFreqDataGridViewTextBoxColumn, Me.ClustFlyFreqDataGridViewTextBoxColumn, Me.CellPhoneDataGridViewTextBoxColumn, Me.OtherfreqDataGridViewTextBoxColumn, Me.OthertextDataGridViewTextBoxColumn, Me.SCDataGridViewTextBoxColumn, Me.CMPNumDataGridViewTextBoxColumn})
@@ -864,6 +865,7 @@ Partial Class ShipTo3
         '
         'InvoicesTblDataGridView
         '
+        Me.InvoicesTblDataGridView.AllowUserToAddRows = False
         Me.InvoicesTblDataGridView.AutoGenerateColumns = False
         Me.InvoicesTblDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.InvoicesTblDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn74, Me.DataGridViewTextBoxColumn75, Me.DataGridViewTextBoxColumn76, Me.DataGridViewTextBoxColumn77, Me.DataGridViewTextBoxColumn78, Me.DataGridViewTextBoxColumn79})
@@ -916,6 +918,7 @@ Partial Class ShipTo3
         '
         'InvChrgsTblDataGridView
         '
+        Me.InvChrgsTblDataGridView.AllowUserToAddRows = False
         Me.InvChrgsTblDataGridView.AutoGenerateColumns = False
         Me.InvChrgsTblDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.InvChrgsTblDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn94, Me.DataGridViewTextBoxColumn95, Me.DataGridViewTextBoxColumn96, Me.DataGridViewTextBoxColumn97, Me.DataGridViewTextBoxColumn98})
@@ -981,6 +984,7 @@ Partial Class ShipTo3
         '
         'ZipcodeDataGridView
         '
+        Me.ZipcodeDataGridView.AllowUserToAddRows = False
         Me.ZipcodeDataGridView.AutoGenerateColumns = False
         Me.ZipcodeDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.ZipcodeDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewCheckBoxColumn1, Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn6, Me.DataGridViewTextBoxColumn7, Me.DataGridViewTextBoxColumn8})

@@ -17,6 +17,7 @@ Public Class Billing2Tests
                 Screens.ClickAndWait(screen.m_CmdSourceLoad)
                 Screens.ClickAndWait(screen.m_CmdTargetLoad)
                 Assert.Equal({"Ann", "Bob"}, screen.TeldeTorDataDataSet.Customers.AsEnumerable().Select(Function(r) r("FirstName")))
+                Assert.Equal({"2", "1"}, {screen.m_TotalSourceCnt.Text, screen.BillingDataGridViewLive.RowCount.ToString()})
                 Assert.Equal({"000007"}, screen.WelreRioCustomerDataSet.Billing.Select(Function(r) r.c_custno))
                 Screens.ClickAndWait(screen.m_CmdMerge)
                 Assert.Equal("2", screen.m_NotAdded.Text)
@@ -32,7 +33,7 @@ Public Class Billing2Tests
     <Fact>
     Public Sub EmptyAlsoDropsMergedRowsNotYetSaved()
         SqlServerStandIn.Fresh()
-        SqlServerStandIn.Execute("TeldeTorData", "INSERT INTO Customers (LastName, Island) VALUES (@p0, @p1)", "Lee", False)
+        SqlServerStandIn.Execute("TeldeTorData", "INSERT INTO Customers (LastName, Island) VALUES (@p0, @p1), (@p2, @p3)", "Lee", False, "Kai", False)
         Screens.Drive(Of Billing2)(
             Sub(screen)
                 Screens.ClickAndWait(screen.m_CmdSourceLoad)

@@ -22,7 +22,7 @@ Public Class BillingTests
                 Assert.Equal({"000121"}, screen.CustomerDataSet.Billing.Select(Function(r) r.c_custno))
                 Assert.Equal({"000007"}, screen.WelreRioCustomerDataSet.Billing.Select(Function(r) r.c_custno))
                 Screens.ClickAndWait(screen.m_CmdMerge)
-                Assert.Equal("1", screen.m_NotAdded.Text)
+                Assert.Equal({"1", "1", "1", "2"}, {screen.m_TotalSourceCnt.Text, screen.m_TargetBefore.Text, screen.m_NotAdded.Text, screen.m_TargetAfter.Text})
                 Prompts.AnswerNext(DialogResult.No)
                 Screens.ClickAndWait(screen.CmdSaveAll)
                 Assert.Equal({"000007|Old|"}, Rows("WelreRioCustomer", "SELECT c_custno, c_company, c_balance FROM Billing"))
@@ -36,7 +36,7 @@ Public Class BillingTests
     <Fact>
     Public Sub EmptiesSourceThenMergesLiveIntoItAndSavesEach()
         SqlServerStandIn.Fresh()
-        SqlServerStandIn.Execute("Customer", "INSERT INTO Billing (c_custno, c_company) VALUES (@p0, @p1)", "000121", "Acme")
+        SqlServerStandIn.Execute("Customer", "INSERT INTO Billing (c_custno, c_company) VALUES (@p0, @p1), (@p2, @p3)", "000121", "Acme", "000122", "Beta")
         SqlServerStandIn.Execute("WelreRioCustomer", "INSERT INTO Billing (c_custno, c_company) VALUES (@p0, @p1)", "000007", "Live Co")
         Screens.Drive(Of Billing)(
             Sub(screen)

@@ -39,15 +39,11 @@ Public Class ImportSalesCallTests
         Assert.Equal(#3/4/2021#, SqlServerStandIn.Scalar(Staging, "SELECT c_dteposted FROM SalesCallTran WHERE c_keyid = '0000000001'"))
     End Sub
 
-    ' Mono's DataGridView, filled while empty with its add-row current, starts a phantom new row and
-    ' then fails on every row removal (NullReferenceException in CancelEdit); .NET does not. The test
-    ' turns the add-row off so that the screen's Load and Delete run as they do on .NET.
     <Fact>
     Public Sub LoadShowsStagingCallsAndDeleteDropsThemAll()
         SqlServerStandIn.Execute(Staging, "INSERT INTO SalesCallTran (c_keyid, c_custno) VALUES ('0000000001', '000001'), ('0000000002', '000002')")
         Screens.Drive(Of ImportSalesCall)(
             Sub(screen)
-                screen.SalesCallTranDataGridView.AllowUserToAddRows = False
                 Screens.ClickAndWait(screen.m_CmdSourceLoad)
                 Assert.Equal(2, screen.SalesCallTranDataGridView.RowCount)
                 Prompts.AnswerNext(DialogResult.Yes)

@@ -17,9 +17,9 @@ Public Class ServiceTests
         Screens.Drive(Of Service)(
             Sub(screen)
                 Screens.ClickAndWait(screen.m_CmdSourceLoad)
-                Assert.Equal(1, screen.CustomerDataSet.ShipTo.Rows.Count)
+                Assert.Equal("1", screen.m_TotalSourceCnt.Text)
                 Screens.ClickAndWait(screen.m_CmdTargetLoad)
-                Assert.Equal(1, screen.WelreRioCustomerDataSet.ShipTo.Rows.Count)
+                Assert.Equal("1", screen.m_TargetBefore.Text)
                 Screens.ClickAndWait(screen.m_CmdMerge)
                 Assert.Equal("1", screen.m_NotAdded.Text)
                 Prompts.AnswerNext(DialogResult.Yes)
@@ -33,7 +33,7 @@ Public Class ServiceTests
     <Fact>
     Public Sub EmptiesStagingThenMergesLiveIntoItAndSavesEach()
         SqlServerStandIn.Fresh()
-        SqlServerStandIn.Execute("Customer", "INSERT INTO ShipTo (c_shipno, c_custno) VALUES (@p0, @p1)", "000121", "000007")
+        SqlServerStandIn.Execute("Customer", "INSERT INTO ShipTo (c_shipno, c_custno) VALUES (@p0, @p1), (@p2, @p3)", "000121", "000007", "000122", "000007")
         SqlServerStandIn.Execute("WelreRioCustomer", "INSERT INTO ShipTo (c_shipno, c_custno, c_company) VALUES (@p0, @p1, @p2)", "000050", "000050", "Acme")
         Screens.Drive(Of Service)(
             Sub(screen)

@@ -38,9 +38,9 @@ Public Class ShipTo2Tests
         Screens.Drive(Of ShipTo2)(
             Sub(screen)
                 Screens.ClickAndWait(screen.m_CmdSourceLoad)
-                Assert.Equal(5, screen.TeldeTorDataDataSet.Customers.Rows.Count)
+                Assert.Equal("5", screen.m_TotalSourceCnt.Text)
                 Screens.ClickAndWait(screen.m_CmdTargetLoad)
-                Assert.Equal(1, screen.WelreRioCustomerDataSet.ShipTo.Rows.Count)
+                Assert.Equal(1, screen.ShipToDataGridView.RowCount)
                 screen.m_RunCnt.Text = "4"
                 Screens.ClickAndWait(screen.m_CmdMerge)
                 Assert.Equal({"2", "1", "1", "2"}, {screen.m_TotRecurringCnt.Text, screen.m_TotRecurAntCnt.Text, screen.m_TotRecurRodentCnt.Text, screen.m_TargetBefore.Text})
@@ -68,9 +68,6 @@ Public Class ShipTo2Tests
             Sub(screen)
                 Screens.ClickAndWait(screen.m_CmdTargetLoad)
                 Assert.Equal(2, screen.WelreRioCustomerDataSet.ShipTo.Rows.Count)
-                ' Mono's grid keeps a pending new row in an emptied list and fails when bound rows
-                ' are then deleted (NullReferenceException in DataGridView.CancelEdit).
-                screen.ShipToDataGridView.AllowUserToAddRows = False
                 Screens.ClickAndWait(screen.m_CmdEmpty)
                 Prompts.AnswerNext(DialogResult.Yes)
                 Screens.ClickAndWait(screen.CmdSaveAll)

@@ -16,7 +16,7 @@ Public Class ShipTo3Tests
         Screens.Drive(Of ShipTo3)(
             Sub(screen)
                 Screens.ClickAndWait(screen.m_CmdSourceLoad)
-                Assert.Equal(2, screen.TeldeTorDataDataSet.Customers.Rows.Count)
+                Assert.Equal("2", screen.m_TotalSourceCnt.Text)
                 Screens.ClickAndWait(screen.m_CmdTargetLoad)
                 Assert.Equal(1, screen.WelreRioCustomerDataSet.ShipTo.Rows.Count)
                 Screens.ClickAndWait(screen.m_CmdMerge)
@@ -68,10 +68,6 @@ Public Class ShipTo3Tests
             Sub(screen)
                 Assert.Equal(3, screen.TeldeTorDataDataSet.InvChrgsTbl.Rows.Count)
                 Dim grid = screen.BillingDataGridView
-                ' Under Mono a grid open to new rows adds a pending new row to a list refilled from
-                ' empty: the grid then hides the merged rows and that row becomes the current invoice.
-                grid.AllowUserToAddRows = False
-                screen.InvoicesTblDataGridView.AllowUserToAddRows = False
                 Screens.ClickAndWait(screen.m_CmdSourceLoad)
                 grid.CurrentCell = grid(0, 1)
                 Screens.Raise(grid, "OnRowHeaderMouseDoubleClick", New DataGridViewCellMouseEventArgs(-1, 1, 5, 5, New MouseEventArgs(MouseButtons.Left, 2, 5, 5, 0)))

@@ -19,6 +19,7 @@ Public Class UpdBillingTests
                 Screens.ClickAndWait(screen.m_CmdTargetLoad)
                 Assert.Equal({"000121", "000122"}, screen.CustomerDataSet.Billing.Select(Function(r) r.c_custno))
                 Assert.Equal({"000121", "000123"}, screen.WelreRioCustomerDataSet.Billing.Select(Function(r) r.c_custno))
+                Assert.Equal({"2", "2"}, {screen.m_TotalSourceCnt.Text, screen.m_TargetBefore.Text})
                 Screens.ClickAndWait(screen.m_CmdMerge)
                 Assert.Equal("1", screen.m_TargetAfter.Text)
                 Prompts.AnswerNext(DialogResult.Yes)
