@@ -163,7 +163,7 @@ Partial Public Class Service
         Main.p_ProGressBar(True, "Deleting Source Datatable...", 2)
 
         Dim lp_SourceDt As DataTable = Me.CustomerDataSet.ShipTo
-        For Each DataRow As DataRow In lp_SourceDt.Rows
+        For Each DataRow As DataRow In lp_SourceDt.Select()
             DataRow.Delete()
         Next
 

@@ -135,7 +135,7 @@ Partial Public Class ShipTo2
     Private Sub m_CmdEmpty_Click(sender As Object, e As EventArgs) Handles m_CmdEmpty.Click
         p_ProGressBar(True, "Deleting Source Datatable...", 2)
 
-        For Each drBil As DataRow In WelreRioCustomerDataSet.ShipTo.Rows
+        For Each drBil As DataRow In WelreRioCustomerDataSet.ShipTo.Select()
             drBil.Delete()
         Next
 

@@ -211,7 +211,7 @@ Public Class ShipTo3
                     End If
                     ' Drops one trailing comma: "Springfield," has length 12, character 12 is ",",
                     ' leaving "Springfield".
-                    If Mid(c_Address, l_Len, 1) = "," Then
+                    If l_Len > 0 AndAlso Mid(c_Address, l_Len, 1) = "," Then
                         c_Address = Mid(c_Address, 1, l_Len - 1)
                     End If
                     t_ShipToRow("c_city") = c_Address

@@ -19,6 +19,7 @@ Public Class TaldarenInvtUpd
             Try
                 Call Main.p_ProGressBar(True, "Updating Taldaren Inventory Data Table...", 1)
                 Me.Validate()
+                Me.InventoryDataGridView.EndEdit()
                 Me.InventoryBindingSource.EndEdit()
                 Me.TableAdapterManagerTaldaren.UpdateAll(Me.TaldarenInventoryDataSet)
                 Call Main.p_ProGressBar(False, "Updating Taldaren Inventory Data Table...", 0)

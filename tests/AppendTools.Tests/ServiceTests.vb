@@ -39,6 +39,7 @@ Public Class ServiceTests
             Sub(screen)
                 Screens.ClickAndWait(screen.m_CmdSourceLoad)
                 Screens.ClickAndWait(screen.m_CmdTargetLoad)
+                Screens.ClickAndWait(screen.m_CmdMergeSource)
                 Screens.ClickAndWait(screen.m_CmdEmpty)
                 Prompts.AnswerNext(DialogResult.Yes)
                 Screens.ClickAndWait(screen.m_CmdSaveSource)

@@ -59,15 +59,19 @@ Public Class ShipTo2Tests
     End Sub
 
     <Fact>
-    Public Sub EmptiesTheLiveServiceRowsAndSavesThat()
+    Public Sub EmptiesTheLiveServiceRowsWithThoseMergedAndSavesThat()
         SqlServerStandIn.Fresh()
-        For Each shipNo In {"000121", "000122"}
+        For Each shipNo In {"000050", "000051"}
             SqlServerStandIn.Execute("WelreRioCustomer", "INSERT INTO ShipTo (c_shipno, c_custno) VALUES (@p0, '000007')", shipNo)
         Next
+        AddCustomer(8, "Kona", DBNull.Value)
+        AddBilling("000008", "96999", "Nowhere")
         Screens.Drive(Of ShipTo2)(
             Sub(screen)
+                Screens.ClickAndWait(screen.m_CmdSourceLoad)
                 Screens.ClickAndWait(screen.m_CmdTargetLoad)
-                Assert.Equal(2, screen.WelreRioCustomerDataSet.ShipTo.Rows.Count)
+                Screens.ClickAndWait(screen.m_CmdMerge)
+                Assert.Equal(3, screen.WelreRioCustomerDataSet.ShipTo.Rows.Count)
                 Screens.ClickAndWait(screen.m_CmdEmpty)
                 Prompts.AnswerNext(DialogResult.Yes)
                 Screens.ClickAndWait(screen.CmdSaveAll)

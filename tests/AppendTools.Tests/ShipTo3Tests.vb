@@ -8,6 +8,8 @@ Public Class ShipTo3Tests
     <Fact>
     Public Sub MergesCustomersIntoServiceRowsAndBuildsTheirMissingZipcodesAndSavesBoth()
         SqlServerStandIn.Fresh()
+        ShipTo2Tests.AddCustomer(5, "", #3/4/2021#)
+        ShipTo2Tests.AddBilling("000005", "96720", "Hilo")
         ShipTo2Tests.AddCustomer(6, "Kona", Date.Today)
         ShipTo2Tests.AddCustomer(7, "Hilo,", #3/4/2021#)
         ShipTo2Tests.AddBilling("000007", "96799-1234", "Kailua")
@@ -16,11 +18,11 @@ Public Class ShipTo3Tests
         Screens.Drive(Of ShipTo3)(
             Sub(screen)
                 Screens.ClickAndWait(screen.m_CmdSourceLoad)
-                Assert.Equal("2", screen.m_TotalSourceCnt.Text)
+                Assert.Equal("3", screen.m_TotalSourceCnt.Text)
                 Screens.ClickAndWait(screen.m_CmdTargetLoad)
                 Assert.Equal(1, screen.WelreRioCustomerDataSet.ShipTo.Rows.Count)
                 Screens.ClickAndWait(screen.m_CmdMerge)
-                Assert.Equal("2", screen.m_NotAdded.Text)
+                Assert.Equal("3", screen.m_NotAdded.Text)
                 Prompts.AnswerNext(DialogResult.Yes)
                 Screens.ClickAndWait(screen.CmdSaveAll)
                 Screens.ClickAndWait(screen.m_CmdMergeSource)
@@ -30,7 +32,7 @@ Public Class ShipTo3Tests
                 Screens.ClickAndWait(screen.m_CmdEmpty)
                 Assert.Equal("0", screen.m_TotalSourceCnt.Text)
             End Sub)
-        Assert.Equal({"000050|000050||||||", "000007|000007|001,No Service Setup|Hilo|96720|ZNULL|1|2021-03-04"},
+        Assert.Equal({"000050|000050||||||", "000007|000007|001,No Service Setup|Hilo|96720|ZNULL|1|2021-03-04", "000005|000005|001,No Service Setup||96720|ZNULL|1|2021-03-04"},
                      ShipTo2Tests.ShipTo("SELECT c_shipno, c_custno, c_srvcode, c_city, c_zip, c_framer, c_daycnt, substr(c_lcdate, 1, 10) FROM ShipTo ORDER BY c_custno DESC"))
         Assert.Equal({"96720|Hilo|HI||", "96799|Kailua|HI|ZNULL|True"},
                      SqlServerStandIn.Table("WelreRioSystem", "SELECT c_zipcode, c_city, c_state, c_county, c_active FROM Zipcode ORDER BY c_zipcode").Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray.Select(Function(v) Trim(v.ToString())))).ToArray())

@@ -1,6 +1,6 @@
 ''' <summary>
-''' The Inventory screen: Load fills Taldaren's Inventory, Save Data writes an edited row back once
-''' the save prompt is answered Yes.
+''' The Inventory screen: Load fills Taldaren's Inventory, Save Data writes a value typed into a cell
+''' back once the save prompt is answered Yes.
 ''' </summary>
 <Collection("SqlServerStandIn")>
 Public Class TaldarenInvtUpdTests
@@ -13,7 +13,11 @@ Public Class TaldarenInvtUpdTests
             Sub(screen)
                 Screens.ClickAndWait(screen.m_CmdSourceLoad)
                 Assert.Equal(1, screen.InventoryBindingSource.Count)
-                screen.InventoryBindingSource.Current("c_descrip") = "Walnut Frame"
+                ' Typed into the cell, which is still being edited when Save Data is clicked.
+                Dim grid = screen.InventoryDataGridView
+                grid.CurrentCell = grid(grid.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.DataPropertyName = "c_descrip").Index, 0)
+                grid.BeginEdit(True)
+                grid.EditingControl.Text = "Walnut Frame"
                 Prompts.AnswerNext(DialogResult.Yes)
                 Screens.ClickAndWait(screen.CmdSaveAll)
             End Sub)
