@@ -145,7 +145,7 @@ Partial Public Class Billing2
         If cWhatFile = "S" Then
             m_TotalSourceCnt.Text = "0"
 
-            CustomerDataSet.Billing.Clear()
+            TeldeTorDataDataSet.Customers.Clear()
             ' Position 1 is "y" so that only Customers is merged. Position 13 is carried over from
             ' the previous value, and position 14 is set to "L".
             m_DataTablesUpd = "y23456789012" & Mid(m_DataTablesUpd, 13, 1) & "L"

@@ -181,7 +181,7 @@ Partial Public Class Service
         If cWhatFile = "S" Then
             m_TotalSourceCnt.Text = "0"
 
-            CustomerDataSet.Billing.Clear()
+            CustomerDataSet.ShipTo.Clear()
             ' Sets character 2 to "y" so only the staging ShipTo merge runs, keeps character 13
             ' and appends "L". The "L" lands at position 14 only if the string already held at
             ' least 13 characters.
@@ -194,7 +194,7 @@ Partial Public Class Service
         End If
 
         If cWhatFile = "T" Then
-            WelreRioCustomerDataSet.Billing.Clear()
+            WelreRioCustomerDataSet.ShipTo.Clear()
 
             ' Same layout with character 6 set to "y", so only the live ShipTo merge runs and
             ' vp_TargetCnt is captured again.

@@ -156,7 +156,7 @@ Partial Public Class ShipTo2
 
         If cWhatFile = "S" Then
             m_TotalSourceCnt.Text = "0"
-            CustomerDataSet.Billing.Clear()
+            TeldeTorDataDataSet.Customers.Clear()
             ' Rebuilds the flag string, keeping position 13 from the old value. Example: old "…T?"
             ' becomes "y23456789012TL", so only position 1 (Customers) is merged when the load
             ' completes.

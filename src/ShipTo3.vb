@@ -550,7 +550,7 @@ Public Class ShipTo3
         If cWhatFile = "S" Then
             m_TotalSourceCnt.Text = "0"
 
-            Me.CustomerDataSet.Billing.Clear()
+            Me.TeldeTorDataDataSet.Customers.Clear()
 
             ' Keeps position 13 and forces position 14 to "L", so the completion handler accepts
             ' the result; for example, "123456789012TL" becomes "y23456789012TL".
@@ -714,9 +714,10 @@ Public Class ShipTo3
     ''' <summary>
     ''' CustomerIDTextBox follows the current Customers row, so double-clicking a row header loads
     ''' that customer's invoices. The charges are then loaded for whichever invoice the invoice box
-    ''' shows after that refill.
+    ''' shows after that refill. A cell's double-click does the same: Mono's grid raises none for
+    ''' a row header.
     ''' </summary>
-    Private Sub BillingDataGridView_RowHeaderMouseDoubleClick(sender As Object, e As DataGridViewCellMouseEventArgs) Handles BillingDataGridView.RowHeaderMouseDoubleClick
+    Private Sub BillingDataGridView_RowHeaderMouseDoubleClick(sender As Object, e As DataGridViewCellMouseEventArgs) Handles BillingDataGridView.RowHeaderMouseDoubleClick, BillingDataGridView.CellMouseDoubleClick
         Dim eft As String = Trim(CustomerIDTextBox.Text)
 
         InvoicesTblTableAdapter.FillByCustNo(Me.TeldeTorDataDataSet.InvoicesTbl, eft)

@@ -11,9 +11,13 @@ Public Class Billing2Tests
         Dim customer = "INSERT INTO Customers (FirstName, LastName, Company, Address, City, State, ZIP, HomePhone, Email, Island) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8, @p9)"
         SqlServerStandIn.Execute("TeldeTorData", customer, "Ann", "Lee", Nothing, "1 Main St", "Hilo,", "HI", "96720-1234", "(808) 555-1234", "ann@lee.com", True)
         SqlServerStandIn.Execute("TeldeTorData", customer, "Bob", "Kai", "Kai Co", "2 Main St", "Hilo", "HI", Nothing, Nothing, "none", False)
+        SqlServerStandIn.Execute("TeldeTorData", customer, "Cal", "Ono", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, False)
         SqlServerStandIn.Execute("WelreRioCustomer", "INSERT INTO Billing (c_custno, c_company) VALUES (@p0, @p1)", "000007", "Old")
         Screens.Drive(Of Billing2)(
             Sub(screen)
+                Screens.ClickAndWait(screen.m_CmdSourceLoad)
+                ' A customer deleted since the first Load is gone after the next one.
+                SqlServerStandIn.Execute("TeldeTorData", "DELETE FROM Customers WHERE FirstName = 'Cal'")
                 Screens.ClickAndWait(screen.m_CmdSourceLoad)
                 Screens.ClickAndWait(screen.m_CmdTargetLoad)
                 Assert.Equal({"Ann", "Bob"}, screen.TeldeTorDataDataSet.Customers.AsEnumerable().Select(Function(r) r("FirstName")))

@@ -35,8 +35,11 @@ Public Class ShipTo2Tests
         Next
         SqlServerStandIn.Execute("WelreRioSystem", "INSERT INTO Zipcode (c_zipcode, c_city, c_state) VALUES ('96720', 'Hilo', 'HI')")
         SqlServerStandIn.Execute("WelreRioCustomer", "INSERT INTO ShipTo (c_shipno, c_custno) VALUES ('000050', '000050')")
+        AddCustomer(12, "Hilo", Date.Today)
         Screens.Drive(Of ShipTo2)(
             Sub(screen)
+                Screens.ClickAndWait(screen.m_CmdSourceLoad)
+                SqlServerStandIn.Execute("TeldeTorData", "DELETE FROM Customers WHERE CustomerID = 12")
                 Screens.ClickAndWait(screen.m_CmdSourceLoad)
                 Assert.Equal("5", screen.m_TotalSourceCnt.Text)
                 Screens.ClickAndWait(screen.m_CmdTargetLoad)

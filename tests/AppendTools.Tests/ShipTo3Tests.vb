@@ -15,8 +15,11 @@ Public Class ShipTo3Tests
         ShipTo2Tests.AddBilling("000007", "96799-1234", "Kailua")
         SqlServerStandIn.Execute("WelreRioSystem", "INSERT INTO Zipcode (c_zipcode, c_city, c_state) VALUES ('96720', 'Hilo', 'HI')")
         SqlServerStandIn.Execute("WelreRioCustomer", "INSERT INTO ShipTo (c_shipno, c_custno) VALUES ('000050', '000050')")
+        ShipTo2Tests.AddCustomer(8, "Hilo", Date.Today)
         Screens.Drive(Of ShipTo3)(
             Sub(screen)
+                Screens.ClickAndWait(screen.m_CmdSourceLoad)
+                SqlServerStandIn.Execute("TeldeTorData", "DELETE FROM Customers WHERE CustomerID = 8")
                 Screens.ClickAndWait(screen.m_CmdSourceLoad)
                 Assert.Equal("3", screen.m_TotalSourceCnt.Text)
                 Screens.ClickAndWait(screen.m_CmdTargetLoad)
@@ -58,7 +61,7 @@ Public Class ShipTo3Tests
     End Sub
 
     <Fact>
-    Public Sub DoubleClickOnACustomersRowHeaderShowsItsInvoicesAndTheChargesOfTheFirst()
+    Public Sub DoubleClickOnACustomersRowShowsItsInvoicesAndTheChargesOfTheFirst()
         SqlServerStandIn.Fresh()
         ShipTo2Tests.AddCustomer(7, "Hilo", Date.Today)
         ShipTo2Tests.AddCustomer(8, "Hilo", Date.Today)
@@ -71,8 +74,11 @@ Public Class ShipTo3Tests
                 Assert.Equal(3, screen.TeldeTorDataDataSet.InvChrgsTbl.Rows.Count)
                 Dim grid = screen.BillingDataGridView
                 Screens.ClickAndWait(screen.m_CmdSourceLoad)
-                grid.CurrentCell = grid(0, 1)
-                Screens.Raise(grid, "OnRowHeaderMouseDoubleClick", New DataGridViewCellMouseEventArgs(-1, 1, 5, 5, New MouseEventArgs(MouseButtons.Left, 2, 5, 5, 0)))
+                ' A double-click on the second customer's first cell, as the grid receives it.
+                Dim cell = grid.GetCellDisplayRectangle(0, 1, False)
+                Dim click As New MouseEventArgs(MouseButtons.Left, 2, cell.X + 5, cell.Y + 5, 0)
+                Screens.Raise(grid, "OnMouseDown", click)
+                Screens.Raise(grid, "OnMouseDoubleClick", click)
                 Assert.Equal({"B200", "B201"}, screen.TeldeTorDataDataSet.InvoicesTbl.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Invoice"))).OrderBy(Function(s) s).ToArray())
                 Assert.Equal({"B200"}, screen.TeldeTorDataDataSet.InvChrgsTbl.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Invoice"))).ToArray())
             End Sub)
