@@ -7,7 +7,8 @@ Imports System.Globalization
 Public Module Main
 
     ' Show or step the shared progress window: True opens it with the number of steps to come,
-    ' False moves it on as the steps left count down to 0. The caller hides it.
+    ' False moves it on as the steps left count down to 0. The caller hides it. Only True shows
+    ' it: under Mono a loader's step can arrive after the load has ended and hidden the window.
     Public Sub p_ProGressBar(ByVal t_Start As Boolean, ByVal t_Title As String, ByVal t_Steps As Integer)
         If t_Start Then
             v_CancelLoadDataSet = False
@@ -16,7 +17,7 @@ Public Module Main
         End If
         v_WorkProGressBar.Text = t_Title
         v_WorkProGressBar.m_ProgressBar.Value = Math.Max(0, Math.Min(v_ProGressStep, v_ProGressStep - t_Steps))
-        If Not v_WorkProGressBar.Visible Then v_WorkProGressBar.Show()
+        If t_Start AndAlso Not v_WorkProGressBar.Visible Then v_WorkProGressBar.Show()
         v_WorkProGressBar.Refresh()
     End Sub
 

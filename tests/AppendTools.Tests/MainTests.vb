@@ -1,6 +1,6 @@
 ''' <summary>
-''' The shared rules every screen rests on: the Yes/No answer, the memory gate, the date strings
-''' and the cleaning of imported cell text.
+''' The shared rules every screen rests on: the Yes/No answer, the progress window, the memory
+''' gate, the date strings and the cleaning of imported cell text.
 ''' </summary>
 Public Class MainTests
 
@@ -12,6 +12,16 @@ Public Class MainTests
         Main.p_GetYesNo()
         Assert.Equal("No", v_ans)
         Assert.Equal({"Save?"}, Prompts.Shown)
+    End Sub
+
+    <Fact>
+    Public Sub OnlyTheStartShowsTheProgressWindowSoALateStepLeavesItHidden()
+        Main.p_ProGressBar(True, "Loading Customer Data...", 2)
+        Assert.True(v_WorkProGressBar.Visible)
+        v_WorkProGressBar.Hide()
+        ' A loader's step that Mono delivers after the load has ended and hidden the window.
+        Main.p_ProGressBar(False, "Loading Source Billing Data....", 0)
+        Assert.False(v_WorkProGressBar.Visible)
     End Sub
 
     <Fact>
