@@ -22,7 +22,7 @@ Public Class CustomerDataSetTests
             .UpdateOrder = WelreRioCustomerDataSetTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete}
     End Function
 
-    ''' <summary>As Billing.vb and Service.2.vb: the first source row's values copied by position into a new target row.</summary>
+    ''' <summary>As Billing.vb and Service.Commands.vb: the first source row's values copied by position into a new target row.</summary>
     Private Shared Sub CopyFirstRow(source As DataTable, target As DataTable)
         Dim rowBuffer = target.NewRow()
         For j = 0 To source.Columns.Count - 1
@@ -92,7 +92,7 @@ Public Class CustomerDataSetTests
         BillingTableAdapterLive.Fill(live.Billing)
 
         Assert.Equal(1, BillingTableAdapterLive.FillByCustNo(live.Billing, "001234"))
-        ' Read late-bound as ShipTo2.3.vb does.
+        ' Read late-bound as ShipTo2.Merge.vb does.
         Dim row As Object = live.Billing.Rows.Cast(Of DataRow).Single()
         Assert.Equal({"001234", "89501", "Reno", "NV"}, New String() {row.c_custno, Trim(row.c_zip), Trim(row.c_city), Trim(row.c_state)})
     End Sub
@@ -105,7 +105,7 @@ Public Class CustomerDataSetTests
         Dim TableAdapterManagerSys As New WelreRioSystemDataSetTableAdapters.TableAdapterManager With {.BackupDataSetBeforeUpdate = False, .ZipcodeTableAdapter = ZipcodeTableAdapter,
             .UpdateOrder = WelreRioSystemDataSetTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete}
         ZipcodeTableAdapter.Fill(WelreRioSystemDataSet.Zipcode)
-        ' The row as Billing2.3.vb writes it.
+        ' The row as Billing2.Loader.vb writes it.
         Dim row = WelreRioSystemDataSet.Zipcode.NewRow
         row("c_zipcode") = "89501" : row("c_city") = "Reno" : row("c_county") = "ZNULL" : row("c_state") = "NV" : row("c_active") = True
         row("c_terrcode") = "ZNU" : row("c_taxcode") = "ZNU" : row("c_dteupdated") = #3/4/2021 1:05:06 PM# : row("c_subcity") = "ZNULL"
