@@ -388,7 +388,7 @@ Partial Public Class ImportExCel
                             ' Cost is written only when above zero, so a missing or zero cost
                             ' never wipes the live cost. N4 uses the current culture: 1234.5
                             ' becomes "1,234.5000" under en-US.
-                            If Convert.ToDouble(nCost) > 0 Then
+                            If nCost > 0 Then
                                 row.c_cost = nCost.ToString("N4")
                                 bChangedOnWHLine = True : bSomethingChangedWH = True
                             End If
@@ -397,19 +397,19 @@ Partial Public Class ImportExCel
                             ' Each price follows the same rule as cost: written only when above
                             ' zero, formatted N2 (12.5 becomes "12.50"), and counted as a price
                             ' change.
-                            If Convert.ToDouble(nPrice1) > 0 Then
+                            If nPrice1 > 0 Then
                                 row.c_price1 = nPrice1.ToString("N2")
                                 bChangedOnWHLine = True : bSomethingChangedWH = True
                             End If
                         End If
                         If m_CheckBoxLength.CheckState = CheckState.Checked Then
-                            If Convert.ToDouble(nPrice2) > 0 Then
+                            If nPrice2 > 0 Then
                                 row.c_price2 = nPrice2.ToString("N2")
                                 bChangedOnWHLine = True : bSomethingChangedWH = True
                             End If
                         End If
                         If m_CheckBoxJoin.CheckState = CheckState.Checked Then
-                            If Convert.ToDouble(nPrice3) > 0 Then
+                            If nPrice3 > 0 Then
                                 row.c_price3 = nPrice3.ToString("N2")
                                 bChangedOnWHLine = True : bSomethingChangedWH = True
                             End If
@@ -418,13 +418,13 @@ Partial Public Class ImportExCel
                         ' checkbox. The checkbox names, not the column numbers, tell which box
                         ' drives which price.
                         If m_CheckBoxUnit.CheckState = CheckState.Checked Then
-                            If Convert.ToDouble(nPrice4) > 0 Then
+                            If nPrice4 > 0 Then
                                 row.c_price4 = nPrice4.ToString("N2")
                                 bChangedOnWHLine = True : bSomethingChangedWH = True
                             End If
                         End If
                         If m_CheckBoxSplitBox.CheckState = CheckState.Checked Then
-                            If Convert.ToDouble(nPrice5) > 0 Then
+                            If nPrice5 > 0 Then
                                 row.c_price5 = nPrice5.ToString("N2")
                                 bChangedOnWHLine = True : bSomethingChangedWH = True
                             End If
@@ -432,25 +432,25 @@ Partial Public Class ImportExCel
                         ' The four alternate prices each have their own checkbox and the same
                         ' above-zero rule.
                         If m_CheckBoxAlt1.CheckState = CheckState.Checked Then
-                            If Convert.ToDouble(nAltPrice1) > 0 Then
+                            If nAltPrice1 > 0 Then
                                 row.c_altprice1 = nAltPrice1.ToString("N2")
                                 bChangedOnWHLine = True : bSomethingChangedWH = True
                             End If
                         End If
                         If m_CheckBoxAlt2.CheckState = CheckState.Checked Then
-                            If Convert.ToDouble(nAltPrice2) > 0 Then
+                            If nAltPrice2 > 0 Then
                                 row.c_altprice2 = nAltPrice2.ToString("N2")
                                 bChangedOnWHLine = True : bSomethingChangedWH = True
                             End If
                         End If
                         If m_CheckBoxAlt3.CheckState = CheckState.Checked Then
-                            If Convert.ToDouble(nAltPrice3) > 0 Then
+                            If nAltPrice3 > 0 Then
                                 row.c_altprice3 = nAltPrice3.ToString("N2")
                                 bChangedOnWHLine = True : bSomethingChangedWH = True
                             End If
                         End If
                         If m_CheckBoxAlt4.CheckState = CheckState.Checked Then
-                            If Convert.ToDouble(nAltPrice4) > 0 Then
+                            If nAltPrice4 > 0 Then
                                 row.c_altprice4 = nAltPrice4.ToString("N2")
                                 bChangedOnWHLine = True : bSomethingChangedWH = True
                             End If
@@ -474,7 +474,7 @@ Partial Public Class ImportExCel
                             ' On-hand stock is written only when above zero, so an import of 0
                             ' cannot clear live stock. It sets only the save flag, not the
                             ' price-change date.
-                            If Convert.ToDouble(nOnHand) > 0 Then
+                            If nOnHand > 0 Then
                                 row.c_onhand = nOnHand.ToString("N2")
                                 bSomethingChangedWH = True
                             End If
@@ -562,7 +562,7 @@ Partial Public Class ImportExCel
                             newDataRow.Item("c_onhand") = "0.00"
                             ' Stock and cost start at zero and take the import value only when it
                             ' is above zero, the same rule as on existing rows.
-                            If Convert.ToDouble(nOnHand) > 0 Then
+                            If nOnHand > 0 Then
                                 newDataRow.Item("c_onhand") = nOnHand.ToString("N2")                                              ' On Hand
                             End If
                             newDataRow.Item("c_aloc") = "0.00"
@@ -575,7 +575,7 @@ Partial Public Class ImportExCel
                             newDataRow.Item("c_type") = [cType]                                                 ' Item Type
                             newDataRow.Item("c_type2") = cType2                                                 ' Item Type
                             newDataRow.Item("c_cost") = "0.0000"
-                            If Convert.ToDouble(nCost) > 0 Then
+                            If nCost > 0 Then
                                 newDataRow.Item("c_cost") = nCost.ToString("N4")
                             End If
                             newDataRow.Item("c_costshp") = "0.0000"

@@ -431,7 +431,7 @@ Partial Public Class ImportExCel
                             f_MainUpdate = True
                         End If
                         If m_CheckBoxCost.CheckState = CheckState.Checked Then
-                            If Convert.ToDouble(l_Cost) > 0 Then
+                            If l_Cost > 0 Then
                                 ' Amounts are stored as text, cost with four decimals and prices
                                 ' with two. "N" formatting adds group separators for the current
                                 ' culture; under en-US, 1234.5 becomes "1,234.5000".
@@ -444,63 +444,63 @@ Partial Public Class ImportExCel
                         ' that order. Each price written sets f_SqlUpdate so the price-change date
                         ' gets stamped.
                         If m_CheckBoxChop.CheckState = CheckState.Checked Then
-                            If Convert.ToDouble(l_Price1) > 0 Then
+                            If l_Price1 > 0 Then
                                 row_Live.c_price1 = l_Price1.ToString("N2")
                                 f_SqlUpdate = True
                                 f_MainUpdate = True
                             End If
                         End If
                         If m_CheckBoxLength.CheckState = CheckState.Checked Then
-                            If Convert.ToDouble(l_Price2) > 0 Then
+                            If l_Price2 > 0 Then
                                 row_Live.c_price2 = l_Price2.ToString("N2")
                                 f_SqlUpdate = True
                                 f_MainUpdate = True
                             End If
                         End If
                         If m_CheckBoxJoin.CheckState = CheckState.Checked Then
-                            If Convert.ToDouble(l_Price3) > 0 Then
+                            If l_Price3 > 0 Then
                                 row_Live.c_price3 = l_Price3.ToString("N2")
                                 f_SqlUpdate = True
                                 f_MainUpdate = True
                             End If
                         End If
                         If m_CheckBoxUnit.CheckState = CheckState.Checked Then
-                            If Convert.ToDouble(l_Price4) > 0 Then
+                            If l_Price4 > 0 Then
                                 row_Live.c_price4 = l_Price4.ToString("N2")
                                 f_SqlUpdate = True
                                 f_MainUpdate = True
                             End If
                         End If
                         If m_CheckBoxSplitBox.CheckState = CheckState.Checked Then
-                            If Convert.ToDouble(l_Price5) > 0 Then
+                            If l_Price5 > 0 Then
                                 row_Live.c_price5 = l_Price5.ToString("N2")
                                 f_SqlUpdate = True
                                 f_MainUpdate = True
                             End If
                         End If
                         If m_CheckBoxAlt1.CheckState = CheckState.Checked Then
-                            If Convert.ToDouble(l_AltPrice1) > 0 Then
+                            If l_AltPrice1 > 0 Then
                                 row_Live.c_altprice1 = l_AltPrice1.ToString("N2")
                                 f_SqlUpdate = True
                                 f_MainUpdate = True
                             End If
                         End If
                         If m_CheckBoxAlt2.CheckState = CheckState.Checked Then
-                            If Convert.ToDouble(l_AltPrice2) > 0 Then
+                            If l_AltPrice2 > 0 Then
                                 row_Live.c_altprice2 = l_AltPrice2.ToString("N2")
                                 f_SqlUpdate = True
                                 f_MainUpdate = True
                             End If
                         End If
                         If m_CheckBoxAlt3.CheckState = CheckState.Checked Then
-                            If Convert.ToDouble(l_AltPrice3) > 0 Then
+                            If l_AltPrice3 > 0 Then
                                 row_Live.c_altprice3 = l_AltPrice3.ToString("N2")
                                 f_SqlUpdate = True
                                 f_MainUpdate = True
                             End If
                         End If
                         If m_CheckBoxAlt4.CheckState = CheckState.Checked Then
-                            If Convert.ToDouble(l_AltPrice4) > 0 Then
+                            If l_AltPrice4 > 0 Then
                                 row_Live.c_altprice4 = l_AltPrice4.ToString("N2")
                                 f_SqlUpdate = True
                                 f_MainUpdate = True
@@ -521,7 +521,7 @@ Partial Public Class ImportExCel
                         ' On-hand counts as a change to save but not as a price change, so it sets
                         ' only f_MainUpdate.
                         If m_CheckBoxOnHand.CheckState = CheckState.Checked Then
-                            If Convert.ToDouble(l_OnHand) > 0 Then
+                            If l_OnHand > 0 Then
                                 row_Live.c_onhand = l_OnHand.ToString("N2")
                                 f_MainUpdate = True
                             End If
@@ -594,7 +594,7 @@ Partial Public Class ImportExCel
                         ' On-hand and cost keep their zero default unless the import gave a
                         ' positive amount. Prices below are written as imported, so an unparsed
                         ' price is stored as zero.
-                        If Convert.ToDouble(l_OnHand) > 0 Then
+                        If l_OnHand > 0 Then
                             row_Inventory.Item("c_onhand") = l_OnHand.ToString("N2")
                         End If
                         row_Inventory.Item("c_aloc") = "0.00"
@@ -610,7 +610,7 @@ Partial Public Class ImportExCel
                         row_Inventory.Item("c_type") = t_Item1
                         row_Inventory.Item("c_type2") = t_ColumnName
                         row_Inventory.Item("c_cost") = "0.0000"
-                        If Convert.ToDouble(l_Cost) > 0 Then
+                        If l_Cost > 0 Then
                             row_Inventory.Item("c_cost") = l_Cost.ToString("N4")
                         End If
                         row_Inventory.Item("c_costshp") = "0.0000"
