@@ -42,8 +42,8 @@ Partial Public Class ImportCust
         ' Starts its own Excel instance. The Close, Quit and releaseObject calls after the Try
         ' block are what shut it down again, so any new early exit added after this point has to
         ' run them too.
-        Dim xlBook As New Microsoft.Office.Interop.Excel.Application
-        Dim xlWorkbook As Microsoft.Office.Interop.Excel.Workbook = xlBook.Workbooks.Open(cWorkFilename)
+        Dim xlApp As New Microsoft.Office.Interop.Excel.Application
+        Dim xlWorkbook As Microsoft.Office.Interop.Excel.Workbook = xlApp.Workbooks.Open(cWorkFilename)
         ' The sheet must be named "default". This lookup and the Open call run before the Try
         ' block, so their errors are not caught by the handler's Catch.
         Dim xlWorksheet As Microsoft.Office.Interop.Excel.Worksheet = CType(xlWorkbook.Worksheets("default"), Microsoft.Office.Interop.Excel.Worksheet)
@@ -52,10 +52,10 @@ Partial Public Class ImportCust
         Dim c As Integer
         Dim iRowCount As Integer = xlWorksheet.Rows.Count
         Dim cell As Object
-        ' UsedRange bounds both loops. zed.Cells(r, c) counts from the range's top-left cell,
+        ' UsedRange bounds both loops. usedRange.Cells(r, c) counts from the range's top-left cell,
         ' while xlWorksheet.Cells(r, 1) counts from A1, so the END and AcctNo checks only line up
         ' with the data when the used range begins at A1.
-        Dim zed As Microsoft.Office.Interop.Excel.Range = xlWorksheet.UsedRange
+        Dim usedRange As Microsoft.Office.Interop.Excel.Range = xlWorksheet.UsedRange
         ' cDirty becomes True once any sheet row yields an account number, and it alone decides
         ' whether saving is enabled at the end.
         Dim cDirty As Boolean = False
@@ -82,7 +82,7 @@ Partial Public Class ImportCust
             ' This flag is set to True when an existing row with the same c_custno is found. The
             ' candidate row is added only while the flag stays False.
             cThisRowHasNoData = True
-            For r = 1 To zed.Rows.Count
+            For r = 1 To usedRange.Rows.Count
                 ' A first cell of END ends the import even if more used rows follow it. Rows after
                 ' END are never read.
                 If Trim(xlWorksheet.Cells(r, 1).value) = "END" Then
@@ -122,9 +122,9 @@ Partial Public Class ImportCust
                     ' entirely. Its c_custno stays ZNULL, so the check further down drops it.
                     If Trim(xlWorksheet.Cells(r, 1).value) <> "AcctNo" Then
                         ''    Once we get to the END of Data ROW FLAG we stop looking for data
-                        For c = 1 To zed.Columns.Count
+                        For c = 1 To usedRange.Columns.Count
 
-                            cell = CType(zed.Cells(r, c), Microsoft.Office.Interop.Excel.Range)
+                            cell = CType(usedRange.Cells(r, c), Microsoft.Office.Interop.Excel.Range)
                             ' Every cell is trimmed into text first. Empty cells give "", which
                             ' the per-column checks treat as "leave ZNULL".
                             cSpreadSheetCell = Trim(cell.value)
@@ -404,8 +404,8 @@ Partial Public Class ImportCust
         ' Closes the workbook, quits the Excel instance started above and hands the three main COM
         ' references to releaseObject. The range and cell references are not passed to it.
         xlWorkbook.Close()
-        xlBook.Quit()
-        releaseObject(xlBook)
+        xlApp.Quit()
+        releaseObject(xlApp)
         releaseObject(xlWorkbook)
         releaseObject(xlWorksheet)
 

@@ -104,7 +104,7 @@ Partial Public Class ImportExCel
             End If
         End If
 
-        Dim x1 As Microsoft.Office.Interop.Excel.Application
+        Dim xlApp As Microsoft.Office.Interop.Excel.Application
         Dim wb As Microsoft.Office.Interop.Excel.Workbook
         Dim ws As Microsoft.Office.Interop.Excel.Worksheet
         Dim cols As Integer
@@ -112,8 +112,8 @@ Partial Public Class ImportExCel
         Dim obj
         Dim usedRange As Microsoft.Office.Interop.Excel.Range
 
-        x1 = New Microsoft.Office.Interop.Excel.Application
-        wb = x1.Workbooks.Open(vx_ExcelFileName)
+        xlApp = New Microsoft.Office.Interop.Excel.Application
+        wb = xlApp.Workbooks.Open(vx_ExcelFileName)
         ' The worksheet must be named "default". A missing file or sheet raises its error before
         ' the Try below, so that Try's handler does not catch it.
         ws = wb.Worksheets("default")
@@ -524,9 +524,9 @@ Partial Public Class ImportExCel
         ' Close and Quit run after the Try, so they also run when a row raises an error and the
         ' import ends early. releaseObject is then given each COM object.
         wb.Close()
-        x1.Quit()
+        xlApp.Quit()
 
-        releaseObject(x1)
+        releaseObject(xlApp)
         releaseObject(wb)
         releaseObject(ws)
 
