@@ -120,9 +120,7 @@ Partial Public Class Service
         ' Worked example: 120 rows at load and 30 appended gives 150 here and 30 in m_NotAdded; N0
         ' adds group separators, so 1500 shows as 1,500 in an English culture.
         m_TargetAfter.Text = ShipToBindingSourceLive.Count.ToString("N0")
-        Dim aa As Int32 = 0
-        aa = ShipToBindingSourceLive.Count
-        m_NotAdded.Text = (aa - vp_TargetCnt).ToString("N0")
+        m_NotAdded.Text = (ShipToBindingSourceLive.Count - vp_TargetCnt).ToString("N0")
         v_WorkProGressBar.Hide()
     End Sub
     ''' <summary>

@@ -718,9 +718,9 @@ Public Class ShipTo3
     ''' a row header.
     ''' </summary>
     Private Sub BillingDataGridView_RowHeaderMouseDoubleClick(sender As Object, e As DataGridViewCellMouseEventArgs) Handles BillingDataGridView.RowHeaderMouseDoubleClick, BillingDataGridView.CellMouseDoubleClick
-        Dim eft As String = Trim(CustomerIDTextBox.Text)
+        Dim custNo As String = Trim(CustomerIDTextBox.Text)
 
-        InvoicesTblTableAdapter.FillByCustNo(Me.TeldeTorDataDataSet.InvoicesTbl, eft)
+        InvoicesTblTableAdapter.FillByCustNo(Me.TeldeTorDataDataSet.InvoicesTbl, custNo)
 
         Dim inv As String = Trim(InvoiceTextBox.Text)
 
