@@ -133,8 +133,8 @@ Public Class CustomerDataSetTests
         ' ShipTo3.vb passes the Customers row's CustomerID, and the trimmed text of CustomerIDTextBox.
         InvoicesTblTableAdapter.FillByCustNo(TeldeTorDataDataSet.InvoicesTbl, 7)
         Assert.Equal({"A100"}, invoices())
-        Dim eft As String = Trim(" 8 ")
-        InvoicesTblTableAdapter.FillByCustNo(TeldeTorDataDataSet.InvoicesTbl, eft)
+        Dim custNo As String = Trim(" 8 ")
+        InvoicesTblTableAdapter.FillByCustNo(TeldeTorDataDataSet.InvoicesTbl, custNo)
         Assert.Equal({"A200", "A201"}, invoices())
 
         Assert.Equal(1, InvChrgsTblTableAdapter.FillByInvNo(TeldeTorDataDataSet.InvChrgsTbl, "A201"))
