@@ -43,10 +43,19 @@ Partial Public Class ImportCust
         ' block are what shut it down again, so any new early exit added after this point has to
         ' run them too.
         Dim xlApp As New Microsoft.Office.Interop.Excel.Application
-        Dim xlWorkbook As Microsoft.Office.Interop.Excel.Workbook = xlApp.Workbooks.Open(cWorkFilename)
-        ' The sheet must be named "default". This lookup and the Open call run before the Try
-        ' block, so their errors are not caught by the handler's Catch.
-        Dim xlWorksheet As Microsoft.Office.Interop.Excel.Worksheet = CType(xlWorkbook.Worksheets("default"), Microsoft.Office.Interop.Excel.Worksheet)
+        Dim xlWorkbook As Microsoft.Office.Interop.Excel.Workbook
+        Dim xlWorksheet As Microsoft.Office.Interop.Excel.Worksheet
+        Try
+            xlWorkbook = xlApp.Workbooks.Open(cWorkFilename)
+            ' The sheet must be named "default".
+            xlWorksheet = CType(xlWorkbook.Worksheets("default"), Microsoft.Office.Interop.Excel.Worksheet)
+        Catch ex As Exception
+            ' A missing file or sheet ends the import here, after the Excel started above is quit.
+            xlApp.Quit()
+            releaseObject(xlApp)
+            MsgBox(ex.Message, vbOKOnly + vbCritical)
+            Exit Sub
+        End Try
         'GET # OF EXCEL ROWS & COLUMNS
         Dim r As Integer
         Dim c As Integer

@@ -87,8 +87,8 @@ Partial Public Class ImportCust
             ' Only rows with tax id "C" that are still marked "N" (not yet imported) are
             ' candidates; all other rows skip to the flag step with v_SaveUpdate False and are
             ' left untouched.
-            If r_rowx("c_taxid") = "C" _
-            And r_rowx("c_updcode") = "N" Then
+            If r_rowx("c_taxid").ToString = "C" _
+            And r_rowx("c_updcode").ToString = "N" Then
                 ' The staging customer number is trimmed before it is used for the lookup, the
                 ' comparison and the new row's key.
                 v_taldarenImportDB_custno = Trim(r_rowx("c_custno")) : v_CustAdd = True
@@ -448,13 +448,13 @@ Partial Public Class ImportCust
                 v_rowItem_arrayAdd.Item("c_colamt") = "0.00"
                 v_rowItem_arrayAdd.Item("c_source") = "ZNULL"
                 v_rowItem_arrayAdd.Item("c_title") = "ZNULL"
-                ' The five misc fields are copied from staging as trimmed text, including c_misc1,
-                ' even when its digits were already used for fax or mobile.
-                v_rowItem_arrayAdd.Item("c_misc1") = Trim(r_rowx("c_misc1"))
-                v_rowItem_arrayAdd.Item("c_misc2") = Trim(r_rowx("c_misc2"))
-                v_rowItem_arrayAdd.Item("c_misc3") = Trim(r_rowx("c_misc3"))
-                v_rowItem_arrayAdd.Item("c_misc4") = Trim(r_rowx("c_misc4"))
-                v_rowItem_arrayAdd.Item("c_misc5") = Trim(r_rowx("c_misc5"))
+                ' The five misc fields are copied from staging as trimmed text, or "ZNULL" when
+                ' null, including c_misc1, even when its digits were already used for fax or mobile.
+                v_rowItem_arrayAdd.Item("c_misc1") = If(IsDBNull(r_rowx("c_misc1")), "ZNULL", Trim(r_rowx("c_misc1")))
+                v_rowItem_arrayAdd.Item("c_misc2") = If(IsDBNull(r_rowx("c_misc2")), "ZNULL", Trim(r_rowx("c_misc2")))
+                v_rowItem_arrayAdd.Item("c_misc3") = If(IsDBNull(r_rowx("c_misc3")), "ZNULL", Trim(r_rowx("c_misc3")))
+                v_rowItem_arrayAdd.Item("c_misc4") = If(IsDBNull(r_rowx("c_misc4")), "ZNULL", Trim(r_rowx("c_misc4")))
+                v_rowItem_arrayAdd.Item("c_misc5") = If(IsDBNull(r_rowx("c_misc5")), "ZNULL", Trim(r_rowx("c_misc5")))
                 v_rowItem_arrayAdd.Item("c_maillist") = True
                 v_rowItem_arrayAdd.Item("c_mailname") = "ZNULL"
                 ' The mailing name copies the cleaned contact unless the contact is the

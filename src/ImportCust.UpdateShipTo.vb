@@ -209,10 +209,10 @@ Partial Public Class ImportCust
                 r.Item("c_ncdate") = DateTime.Now()
                 r.Item("c_lcdate") = DateTime.Now()
                 r.Item("c_mapcode") = dr
-                r.Item("c_misc1") = Trim(row.Item("c_misc1"))
-                r.Item("c_misc2") = Trim(row.Item("c_misc2"))
-                r.Item("c_misc3") = Trim(row.Item("c_misc3"))
-                r.Item("c_misc4") = Trim(row.Item("c_misc4"))
+                r.Item("c_misc1") = If(IsDBNull(row.Item("c_misc1")), "ZNULL", Trim(row.Item("c_misc1")))
+                r.Item("c_misc2") = If(IsDBNull(row.Item("c_misc2")), "ZNULL", Trim(row.Item("c_misc2")))
+                r.Item("c_misc3") = If(IsDBNull(row.Item("c_misc3")), "ZNULL", Trim(row.Item("c_misc3")))
+                r.Item("c_misc4") = If(IsDBNull(row.Item("c_misc4")), "ZNULL", Trim(row.Item("c_misc4")))
                 r.Item("c_misc5") = "001,Main Host Office"
                 r.Item("c_maillist") = True
                 r.Item("c_mailname") = "ZNULL"
@@ -307,7 +307,7 @@ Partial Public Class ImportCust
             For Each row As DataRow In EntRows.Rows
                 ' Delete only marks each row; the UpdateAll that follows sends the deletes to the
                 ' database.
-                If row.Item("c_taxid") = "R" Then row.Delete()
+                If row.Item("c_taxid").ToString = "R" Then row.Delete()
             Next row
 
             Call p_ProGressBar(False, "Updating Source Import Data Table...", 1)

@@ -113,10 +113,17 @@ Partial Public Class ImportExCel
         Dim usedRange As Microsoft.Office.Interop.Excel.Range
 
         xlApp = New Microsoft.Office.Interop.Excel.Application
-        wb = xlApp.Workbooks.Open(vx_ExcelFileName)
-        ' The worksheet must be named "default". A missing file or sheet raises its error before
-        ' the Try below, so that Try's handler does not catch it.
-        ws = wb.Worksheets("default")
+        Try
+            wb = xlApp.Workbooks.Open(vx_ExcelFileName)
+            ' The worksheet must be named "default".
+            ws = wb.Worksheets("default")
+        Catch ex As Exception
+            ' A missing file or sheet ends the import here, after the Excel started above is quit.
+            xlApp.Quit()
+            releaseObject(xlApp)
+            MsgBox(ex.Message, vbCritical)
+            Exit Sub
+        End Try
 
         Dim rows As Integer = ws.Rows.Count
 
@@ -221,7 +228,7 @@ Partial Public Class ImportExCel
                                     If Trim(m_AdjustItemNoRemoveTextBox.Text) <> "" Then  ' Before this any Adjustment, remove 
                                         vx_Len = Len(vx_FullItemNo)
                                         vx_LenFrom = Len(Trim(m_AdjustItemNoRemoveTextBox.Text))
-                                        vx_ItemNo = Mid(vx_FullItemNo, (vx_LenFrom + 1), vx_Len - vx_LenFrom)
+                                        vx_ItemNo = Mid(vx_FullItemNo, (vx_LenFrom + 1))
                                         vx_FullItemNo = vx_ItemNo
                                     End If
                                     vx_ItemNo = Trim(m_AdjustItemNoInsertTextBox.Text) + vx_FullItemNo   ' Then add this adjustment...
@@ -231,10 +238,11 @@ Partial Public Class ImportExCel
                                     ' RemoveFrom example: remove text "AB", empty insert text and
                                     ' item "AB500" give "500". With insert text "C" the result is
                                     ' "C500". The cut goes by length only, so "QQ500" also gives
-                                    ' "500".
+                                    ' "500", and a number no longer than the remove text is cut
+                                    ' to "".
                                     vx_Len = Len(vx_FullItemNo)
                                     vx_LenFrom = Len(Trim(m_AdjustItemNoRemoveTextBox.Text))
-                                    vx_FullItemNo = Mid(vx_FullItemNo, (vx_LenFrom + 1), vx_Len - vx_LenFrom)
+                                    vx_FullItemNo = Mid(vx_FullItemNo, (vx_LenFrom + 1))
                                     vx_ItemNo = Trim(m_AdjustItemNoInsertTextBox.Text) + vx_FullItemNo ' What if Previous Adjustment Exist, yes go with This...
                                     vx_FullItemNo = vx_ItemNo
                                 End If

@@ -174,10 +174,19 @@ Public Class ImportSalesCall
         Call Main.p_GetYesNo()
         If DeclareSystemVar.v_ans <> "No" Then
             ' Excel is started and the workbook and its "default" sheet are opened before the Try
-            ' block, so a failure here leaves this handler before the cleanup below.
+            ' block; a failure here quits Excel and leaves this handler before the cleanup below.
             Dim xlApp As New Excel.ApplicationClass
-            Dim xlBook As Excel.Workbook = xlApp.Workbooks.Open(FileSource)
-            Dim xlSheet As Excel.Worksheet = xlBook.Worksheets("default")
+            Dim xlBook As Excel.Workbook
+            Dim xlSheet As Excel.Worksheet
+            Try
+                xlBook = xlApp.Workbooks.Open(FileSource)
+                xlSheet = xlBook.Worksheets("default")
+            Catch Exp As Exception
+                xlApp.Quit()
+                releaseObject(xlApp)
+                MsgBox(Exp.Message, MsgBoxStyle.OkOnly Or MsgBoxStyle.Critical)
+                Exit Sub
+            End Try
             Dim intLoop As Integer = xlSheet.Rows.Count()
             Dim iRow As Integer
             Dim iCell As Integer

@@ -63,6 +63,17 @@ Public Class ImportCustTests
     End Sub
 
     <Fact>
+    Public Sub ImportWithoutTheWorkbookShowsWhyAndLeavesImportOn()
+        Screens.Drive(Of ImportCust)(
+            Sub(screen)
+                Prompts.AnswerNext(DialogResult.Yes)
+                Screens.ClickAndWait(screen.m_CmdImport)
+                Assert.Contains("ImportCust.xlsx", Prompts.Shown(1))
+                Assert.True(screen.m_CmdImport.Enabled)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub LoadShowsStagingCustomersThroughTheFourFilters()
         Stage("000001", "C", "N") : Stage("000002", "C", "Y") : Stage("000003", "R", "N")
         Screens.Drive(Of ImportCust)(
@@ -96,6 +107,18 @@ Public Class ImportCustTests
     End Sub
 
     <Fact>
+    Public Sub DeleteDropsTheMarkedRowsAndKeepsOneWithoutTaxId()
+        Stage("000001", "R", "N") : Stage("000002", Nothing, "N")
+        Screens.Drive(Of ImportCust)(
+            Sub(screen)
+                Screens.ClickAndWait(screen.m_CmdSourceLoad)
+                Prompts.AnswerNext(DialogResult.Yes)
+                Screens.ClickAndWait(screen.m_CmdSourceDelete)
+            End Sub)
+        Assert.Equal("000002", SqlServerStandIn.Scalar(Staging, "SELECT c_custno FROM CustImport ORDER BY c_custno"))
+    End Sub
+
+    <Fact>
     Public Sub UpdateAddsStagingCustomersMissingFromLiveBilling()
         Customer("000001")
         Stage("000001", "C", "N") : Stage("000002", "C", "N", "1 (937) 555-1234")
@@ -114,8 +137,23 @@ Public Class ImportCustTests
     End Sub
 
     <Fact>
+    Public Sub UpdateSkipsStagingRowsWithoutTaxIdOrUpdCodeAndAddsOneWithoutMiscAsZNULL()
+        Stage("000001", "C", "N") : Stage("000002", Nothing, "N") : Stage("000003", "C", Nothing)
+        SqlServerStandIn.Execute(Staging, "UPDATE CustImport SET c_misc2 = NULL")
+        Screens.Drive(Of ImportCust)(
+            Sub(screen)
+                Screens.ClickAndWait(screen.m_CmdSourceLoad)
+                Screens.Raise(screen.m_CheckBoxDescrip, "OnClick", EventArgs.Empty)
+                Prompts.AnswerNext(DialogResult.Yes)
+                Screens.ClickAndWait(screen.m_CmdUpdateInvt)
+            End Sub)
+        Assert.Equal({"000001|ZNULL"}, From r In SqlServerStandIn.Table(Live, "SELECT c_custno, c_misc2 FROM Billing").Rows.Cast(Of DataRow) Select Trim(r(0)) & "|" & Trim(r(1)))
+    End Sub
+
+    <Fact>
     Public Sub ShipToAddsASiteForEachCustomerWithoutOne()
         Customer("000001") : Customer("000002") : Customer("000003")
+        SqlServerStandIn.Execute(Live, "UPDATE Billing SET c_misc1 = NULL WHERE c_custno = '000003'")
         SqlServerStandIn.Execute(Live, "INSERT INTO ShipTo (c_shipno, c_custno) VALUES ('000900', '000002')")
         Screens.Drive(Of ImportCust)(
             Sub(screen)
@@ -124,8 +162,8 @@ Public Class ImportCustTests
                 Assert.Equal("2", screen.m_TotShipToCnt.Text)
             End Sub)
         Assert.Equal(3, SqlServerStandIn.Scalar(Live, "SELECT COUNT(*) FROM ShipTo"))
-        Dim sites = SqlServerStandIn.Table(Live, "SELECT c_shipno, c_custno, c_selname, c_misc5 FROM ShipTo WHERE c_shipno <> '000900' ORDER BY c_shipno").Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray.Select(Function(v) Trim(v))))
-        Assert.Equal({"000101|000001|000101,Old Customer|001,Main Host Office", "000102|000003|000102,Old Customer|001,Main Host Office"}, sites)
+        Dim sites = SqlServerStandIn.Table(Live, "SELECT c_shipno, c_custno, c_selname, c_misc1, c_misc5 FROM ShipTo WHERE c_shipno <> '000900' ORDER BY c_shipno").Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray.Select(Function(v) Trim(v))))
+        Assert.Equal({"000101|000001|000101,Old Customer|ZNULL|001,Main Host Office", "000102|000003|000102,Old Customer|ZNULL|001,Main Host Office"}, sites)
     End Sub
 
     <Fact>

@@ -64,6 +64,33 @@ Public Class ImportExCelTests
     End Sub
 
     <Fact>
+    Public Sub ImportCutsAnItemNumberShorterThanTheRemoveTextToTheInsertTextInBothModes()
+        TestWorkbook.Write(Workbook, {"AB1", "Short"}, {"XYZ123", "Long"})
+        For Each insert In {True, False}
+            Screens.Drive(Of ImportExCel)(
+                Sub(screen)
+                    If insert Then screen.m_RadioItemInsert.PerformClick() Else screen.m_RadioItemRemoveFrom.PerformClick()
+                    screen.m_AdjustItemNoRemoveTextBox.Text = "XYZ1"
+                    screen.m_AdjustItemNoInsertTextBox.Text = "Q"
+                    Prompts.AnswerNext(DialogResult.Yes)
+                    Screens.ClickAndWait(screen.m_CmdImport)
+                    Assert.Equal({"Q", "Q23"}, From r As DataRow In screen.TaldarenInventoryDataSet.InvtImport.Rows Select Trim(r("c_itemno")))
+                End Sub)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub ImportWithoutTheWorkbookShowsWhyAndLeavesImportOn()
+        Screens.Drive(Of ImportExCel)(
+            Sub(screen)
+                Prompts.AnswerNext(DialogResult.Yes)
+                Screens.ClickAndWait(screen.m_CmdImport)
+                Assert.Contains("Import.xlsx", Prompts.Shown(1))
+                Assert.True(screen.m_CmdImport.Enabled)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub LoadShowsStagingItemsThroughTheFourFilters()
         Stage("AB1") : Stage("AB2", "Y") : Stage("AB3", "N", "R")
         Screens.Drive(Of ImportExCel)(

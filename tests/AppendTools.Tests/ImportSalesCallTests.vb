@@ -40,6 +40,17 @@ Public Class ImportSalesCallTests
     End Sub
 
     <Fact>
+    Public Sub ImportWithoutTheWorkbookShowsWhyAndLeavesImportOn()
+        Screens.Drive(Of ImportSalesCall)(
+            Sub(screen)
+                Prompts.AnswerNext(DialogResult.Yes)
+                Screens.ClickAndWait(screen.m_CmdImport)
+                Assert.Contains("SalesCallCaltanor.xlsx", Prompts.Shown(1))
+                Assert.True(screen.m_CmdImport.Enabled)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub LoadShowsStagingCallsAndDeleteDropsThemAll()
         SqlServerStandIn.Execute(Staging, "INSERT INTO SalesCallTran (c_keyid, c_custno) VALUES ('0000000001', '000001'), ('0000000002', '000002')")
         Screens.Drive(Of ImportSalesCall)(
