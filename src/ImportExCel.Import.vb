@@ -226,7 +226,6 @@ Partial Public Class ImportExCel
                                 '----Insert From Left----
                                 If m_RadioItemInsert.Checked Then
                                     If Trim(m_AdjustItemNoRemoveTextBox.Text) <> "" Then  ' Before this any Adjustment, remove 
-                                        vx_Len = Len(vx_FullItemNo)
                                         vx_LenFrom = Len(Trim(m_AdjustItemNoRemoveTextBox.Text))
                                         vx_ItemNo = Mid(vx_FullItemNo, (vx_LenFrom + 1))
                                         vx_FullItemNo = vx_ItemNo
@@ -240,7 +239,6 @@ Partial Public Class ImportExCel
                                     ' "C500". The cut goes by length only, so "QQ500" also gives
                                     ' "500", and a number no longer than the remove text is cut
                                     ' to "".
-                                    vx_Len = Len(vx_FullItemNo)
                                     vx_LenFrom = Len(Trim(m_AdjustItemNoRemoveTextBox.Text))
                                     vx_FullItemNo = Mid(vx_FullItemNo, (vx_LenFrom + 1))
                                     vx_ItemNo = Trim(m_AdjustItemNoInsertTextBox.Text) + vx_FullItemNo ' What if Previous Adjustment Exist, yes go with This...
